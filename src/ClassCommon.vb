@@ -40,6 +40,31 @@ Public Class ClassCommon
         End Try
         Return i
     End Function
+    ''' <summary>
+    ''' The values go in as the parameters @p0, @p1, ... of the SQL, in the order they are given.
+    ''' </summary>
+    Public Shared Function return_dt(ByVal sql As String, ByVal ParamArray values() As Object) As DataTable
+        con.Close()
+        con.Open()
+        Dim Dt As New DataTable
+        Dim ss As New SqlDataAdapter(WithValues(sql, values))
+        ss.Fill(Dt)
+        Return Dt
+    End Function
+    Public Shared Function execute_query(ByVal sql As String, ByVal ParamArray values() As Object) As Integer
+        con.Close()
+        con.Open()
+        Dim i As Integer = WithValues(sql, values).ExecuteNonQuery()
+        con.Close()
+        Return i
+    End Function
+    Private Shared Function WithValues(ByVal sql As String, ByVal values() As Object) As SqlCommand
+        Dim c As New SqlCommand(sql, con)
+        For i As Integer = 0 To values.Length - 1
+            c.Parameters.AddWithValue("@p" & i, values(i))
+        Next
+        Return c
+    End Function
     Public Shared Sub FillListView(ByRef lvList As ListView, ByRef myData As SqlDataReader)
         While myData.Read
             Dim lvtListView As New ListViewItem

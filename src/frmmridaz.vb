@@ -1,0 +1,6 @@
+Public Class frmmridaz
+
+    Private Sub BtnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnClose.Click
+        Me.Close()
+    End Sub
+End Class
