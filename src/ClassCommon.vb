@@ -5,7 +5,7 @@ Imports System.Text
 Public Class ClassCommon
     Public Shared UserName As String
     Public Shared Designation As String
-    Public Shared con As New SqlConnection("Data source=203.0.113.10;Initial catalog=lab_db;User Id=lab_user;Password=<password>")
+    Public Shared con As New SqlConnection(My.Settings.ConnString)
     Public Shared cmd As New SqlCommand()
     Public Shared Sub global_Name(ByVal Name As String, ByVal profile As String)
         UserName = Name

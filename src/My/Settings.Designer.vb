@@ -44,6 +44,15 @@ Namespace My
                 Return defaultInstance
             End Get
         End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.Configuration.DefaultSettingValueAttribute("Data Source=127.0.0.1,1433;Initial Catalog=lab_db;User Id=lab_user;Password=lab_pass")> _
+        Public ReadOnly Property ConnString() As String
+            Get
+                Return CType(Me("ConnString"), String)
+            End Get
+        End Property
     End Class
 End Namespace
 
