@@ -5,7 +5,7 @@ Public Class FrmSuperUser
     Dim iuid, iuser, ipsw As String
 
     Private Sub FrmSuperUser_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        If ModuleGlobalVariable.UID = "labadmin" Then
+        If ModuleGlobalVariable.UID = "weltara" Then
             userid = "labadmin"
             iuid = ClassCommon.MD5Encrypt(userid)
         Else
