@@ -23,7 +23,6 @@ Module SqlServer
         Dim isNew As Boolean = Not IO.File.Exists(file)
         db = New SqliteConnection("Data Source=" & file)
         db.Open()
-        db.CreateFunction(Of Object, Object, Object)("isnull", Function(a, b) If(a Is Nothing OrElse IsDBNull(a), b, a))
         If isNew Then
             Using c As New SqliteCommand(IO.File.ReadAllText(schema), db)
                 c.ExecuteNonQuery()
@@ -247,12 +246,13 @@ Module SqlServer
     End Function
 
     ''' <summary>
-    ''' Runs the T-SQL on SQLite after translating what SQLite lacks (isnull is a function of the
-    ''' connection). Each result set goes back as COLMETADATA, ROWs and DONE; statements that
-    ''' return no rows as one DONE with the rows affected.
+    ''' Runs the T-SQL on SQLite after translating what SQLite lacks (isnull, truncate table). Each
+    ''' result set goes back as COLMETADATA, ROWs and DONE; statements that return no rows as one
+    ''' DONE with the rows affected.
     ''' </summary>
     Function Execute(ByVal sql As String, ByVal values As List(Of KeyValuePair(Of String, Object))) As Byte()
         sql = Regex.Replace(sql, "\btruncate\s+table\b", "delete from", RegexOptions.IgnoreCase)
+        sql = Regex.Replace(sql, "\bisnull\s*\(", "ifnull(", RegexOptions.IgnoreCase)
         Dim w As New MemoryStream
         Dim dones As New List(Of Integer)
         Try
