@@ -148,7 +148,7 @@ Public Class LabDLC
         Dim str_insert As String
 
         ' Deleting before inserting keeps one row for this test per report and year.
-        str_insert = "delete from tblpathreport where ctest='DIFFERENTIAL LEUCOCYTE COUNT' and nRepId='" & SqlText(repid) & "' and nfiyear='" & SqlText(repyear) & "'"
+        str_insert = "delete from tblpathreport where ctest='DIFFERENTIAL LEUCOCYTE COUNT' and nRepId='" & SqlText(repid) & "' and nYear='" & SqlText(repyear) & "'"
         ClassCommon.execute_query(str_insert)
 
         ' fld1 to fld5 hold the percentages, fld6 to fld10 the absolute counts and fld11 the TLC.
