@@ -21,20 +21,20 @@ Public Class FrmMTVReporttoRefferal
         End If
     End Sub
     Sub UnpaidServicereport()
-
-
+        fillreport(" and nMot=0")
     End Sub
     Sub unpaidDocRepot()
     End Sub
     Sub unpaiddocandservicereport()
-
+        fillreport(" and nMot=0 and cRefferedBy=@p2")
     End Sub
     Sub AllServicereport()
-
+        fillreport("")
     End Sub
     Sub AllDocRepot()
     End Sub
     Sub Alldocandservicereport()
+        fillreport(" and cRefferedBy=@p2")
     End Sub
     Sub unpaidreport()
         DgvRefferalReport3.Rows.Clear()
@@ -47,10 +47,25 @@ Public Class FrmMTVReporttoRefferal
         End If
     End Sub
     Sub PaidServicereport()
+        fillreport(" and nMot<>0")
     End Sub
     Sub PaidDocRepot()
     End Sub
     Sub Paiddocandservicereport()
+        fillreport(" and nMot<>0 and cRefferedBy=@p2")
+    End Sub
+    ''' <summary>
+    ''' One row per receipt of valid entries between the two dates, with the motivation paid against
+    ''' it; filter narrows the receipts, @p2 being the motivator chosen in CmbMitivate.
+    ''' </summary>
+    Sub fillreport(ByVal filter As String)
+        Dim dt As DataTable = ClassCommon.return_dt("select distinct nTestId,nfiyear,cTestDate,cPatientName,nDiscount,nNetPayable,(select isnull(sum(nMotivation),0) from TblAcMotivationVoucherDetails where cMRno=nTestId and nMRYear=nfiyear) from TblPatientTestentry where nok=1 and intj>=@p0 and intj<=@p1" & filter & " order by nfiyear,nTestId", ClassCommon.CalDate(DtDtae.Value.Date), ClassCommon.CalDate(DtTo.Value.Date), CmbMitivate.Text)
+        Dim total As Double = 0
+        For i As Integer = 0 To dt.Rows.Count - 1
+            DgvRefferalReport3.Rows.Add(i + 1, Format(dt.Rows(i)(2), "dd/MMM/yyyy"), dt.Rows(i)(3), dt.Rows(i)(4), dt.Rows(i)(5), dt.Rows(i)(6), dt.Rows(i)(0), dt.Rows(i)(1))
+            total = total + dt.Rows(i)(5)
+        Next
+        TxtTotal.Text = total
     End Sub
     Sub paidreport()
         DgvRefferalReport3.Rows.Clear()
