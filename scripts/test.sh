@@ -1,9 +1,10 @@
 #!/usr/bin/env bash
-# Installs what is missing, builds, starts the SQL Server stand-in on port 14330 with a fresh
-# database file, runs the tests under Xvfb, and stops the stand-in.
+# Installs what is missing, sets up the PDF printer queue, builds, starts the SQL Server stand-in
+# on port 14330 with a fresh database file, runs the tests under Xvfb, and stops the stand-in.
 set -e
 cd "$(dirname "$0")/.."
 bash scripts/setup.sh
+bash scripts/printer.sh
 export MONO_IOMAP=all
 dotnet build stubs/SqlServer/SqlServer.vbproj -nologo -v q
 db=$(mktemp -u /tmp/prinelia-test-XXXXXX.db)

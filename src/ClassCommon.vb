@@ -214,7 +214,7 @@ Public Class ClassCommon
             End If
         Next
 
-        System.Runtime.InteropServices.Marshal.ReleaseComObject(objApp)
+        If System.Runtime.InteropServices.Marshal.IsComObject(objApp) Then System.Runtime.InteropServices.Marshal.ReleaseComObject(objApp)
 
         MsgBox("Export to Excel Complete", MsgBoxStyle.Information)
 

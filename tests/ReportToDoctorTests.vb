@@ -27,6 +27,9 @@ Public Class ReportToDoctorTests
         Assert.Equal(New String() {}, Show(form, form.RdbPaid, "Dr B"))
         Assert.Equal({"Sita:0"}, Show(form, form.RdbUnpaid, "Dr A"))
         Assert.Equal("90", form.TxtTotal.Text)
+        Show(form, form.RdbAll, Nothing)
+        Dim lines() As String = ExportTests.Export(Sub() form.Button1.PerformClick())
+        Assert.Equal(8, lines.Length)
         form.Close()
     End Sub
 End Class
