@@ -1,15 +1,9 @@
-Imports System.Reflection
-
 Public Class TestResultTests
     Const DLC As String = "DIFFERENTIAL LEUCOCYTE COUNT"
 
-    Private Shared Sub Raise(ByVal target As Object, ByVal method As String, ByVal e As EventArgs)
-        target.GetType().GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, {target, e})
-    End Sub
-
     Private Shared Sub TypeResult(ByVal report As FrmTestReport, ByVal row As Integer, ByVal result As String)
         report.DgvTestReport.Rows(row).Cells(1).Value = result
-        GetType(DataGridView).GetMethod("OnCellEndEdit", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(report.DgvTestReport, {New DataGridViewCellEventArgs(1, row)})
+        Raise(report.DgvTestReport, "OnCellEndEdit", New DataGridViewCellEventArgs(1, row))
     End Sub
 
     Private Shared Sub EnterDlc(ByVal dlc As LabDLC, ByVal ParamArray percents() As String)

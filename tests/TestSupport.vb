@@ -15,6 +15,14 @@ Public Module TestDb
         UID = "labadmin"
         ADM = 1
     End Sub
+
+    ''' <summary>
+    ''' Runs a form's private event handler (target, e), or a control's protected On... method (e).
+    ''' </summary>
+    Public Sub Raise(ByVal target As Object, ByVal method As String, ByVal e As EventArgs)
+        Dim m As MethodInfo = target.GetType().GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance)
+        m.Invoke(target, If(m.GetParameters().Length = 2, {target, e}, {e}))
+    End Sub
 End Module
 
 ''' <summary>
