@@ -328,7 +328,7 @@ Public Class FrmMTVMatrixReport
                         ' The cut is booked at default rates as a voucher row with nReduction 0
                         ' and nMotivation equal to the clamped cut. For cuts 150 and 100 with
                         ' discount 60, the row holds 190 and nDiscount 60.
-                        Dim insts As String = "insert into TblAcMotivationVoucherDetails(nMtTotal,nReduction,nCRN,nYear,cMRno,nAmount,nMotivation,cService,nDiscount,intj,nMRYear) values('" & dittotal & "','0','0','" & SqlText(dt.Rows(i)(1)) & "','" & SqlText(dt.Rows(i)(0)) & "','0','" & dittotal & "','','" & ditest & "','" & ClassCommon.CalDate(Now.Date) & "','" & SqlText(dt.Rows(i)(1)) & "')"
+                        Dim insts As String = "insert into TblAcMotivationVoucherDetails(nMTotal,nReduction,nCRN,nYear,cMRno,nAmount,nMotivation,cService,nDiscount,intj,nMRYear) values('" & dittotal & "','0','0','" & SqlText(dt.Rows(i)(1)) & "','" & SqlText(dt.Rows(i)(0)) & "','0','" & dittotal & "','','" & ditest & "','" & ClassCommon.CalDate(Now.Date) & "','" & SqlText(dt.Rows(i)(1)) & "')"
                         ClassCommon.execute_query(insts)
                         ' Writing today's date into nMot is what takes the receipt out of every
                         ' nMot='0' query, so it is not settled twice. The update matches every

@@ -75,7 +75,7 @@ Public Class FrmMTVMotivatorPayment
         If dt.Rows.Count > 0 Then
             CmbMrMotivation.Items.Add("")
             For i As Integer = 0 To dt.Rows.Count - 1
-                CmbMrMotivation.Items.Add(dt.Rows(i)(0))
+                CmbMrMotivation.Items.Add(dt.Rows(i)(0).ToString)
             Next
         End If
     End Sub
@@ -290,6 +290,7 @@ Public Class FrmMTVMotivatorPayment
             If dt.Rows.Count > 0 Then
                 TxtDate.Text = dt.Rows(0)(0)
                 CmbPayTo.Text = dt.Rows(0)(1)
+                If Not CmbRefferedBy.Items.Contains(dt.Rows(0)(2)) Then CmbRefferedBy.Items.Add(dt.Rows(0)(2))
                 CmbRefferedBy.Text = dt.Rows(0)(2)
                 TxtNaration.Text = dt.Rows(0)(3)
                 TxtMrTotal.Text = dt.Rows(0)(4)
