@@ -2,7 +2,7 @@ Imports System.Reflection
 
 ''' <summary>
 ''' Points the program at the SQL Server stand-in that scripts/test.sh starts on port 14330, and
-''' empties the tables before a test (TblUID keeps labadmin).
+''' empties the tables before a test (TblUID keeps labadmin, password admin123).
 ''' </summary>
 Public Module TestDb
     Public Sub Reset()
@@ -11,7 +11,8 @@ Public Module TestDb
         For Each table In {"TblTestMaster", "TblChemical", "TblPrinter", "TblDoc", "TblPatientTestentry", "TblPathReport", "TblCltrReport", "TblMotivatorVoucher", "TblAcMotivationVoucherDetails"}
             ClassCommon.execute_query("delete from " & table)
         Next
-        ClassCommon.execute_query("delete from TblUID where cID<>@p0", ClassCommon.MD5Encrypt("labadmin"))
+        ClassCommon.execute_query("delete from TblUID")
+        ClassCommon.execute_query("insert into TblUID(cID,cPassword,nADM) values(@p0,@p1,1)", ClassCommon.MD5Encrypt("labadmin"), ClassCommon.MD5Encrypt("admin123"))
         UID = "labadmin"
         ADM = 1
     End Sub
