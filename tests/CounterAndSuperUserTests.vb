@@ -10,7 +10,7 @@ Public Class CounterAndSuperUserTests
         counter.Show()
         counter.CbxConsolidated.Checked = True
         counter.Button1.PerformClick()
-        Assert.Equal({"1|CBC|2|400", "2|SUGAR|1|100"}, counter.DgvDateWise.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).Select(Function(r) String.Join("|", r.Cells.Cast(Of DataGridViewCell).Select(Function(c) c.Value))))
+        Assert.Equal({"1|CBC|2|400", "2|SUGAR|1|100"}, Grid(counter.DgvDateWise))
         Assert.Equal("500", counter.TextBox1.Text)
         Assert.Equal("N/A", counter.TextBox2.Text)
         counter.Close()

@@ -1,8 +1,4 @@
 Public Class MotivatorTests
-    Private Shared Function Grid(ByVal dgv As DataGridView) As String()
-        Return dgv.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).Select(Function(r) String.Join("|", r.Cells.Cast(Of DataGridViewCell).Select(Function(c) c.Value))).ToArray()
-    End Function
-
     Private Shared Sub RegisterTwoForDrAAndOneForDrB()
         TestDb.Reset()
         PatientRegistrationTests.AddMasters()

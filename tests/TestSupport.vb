@@ -18,6 +18,13 @@ Public Module TestDb
     End Sub
 
     ''' <summary>
+    ''' The grid's rows, new row left out, each as its cell values joined by "|".
+    ''' </summary>
+    Public Function Grid(ByVal dgv As DataGridView) As String()
+        Return dgv.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).Select(Function(r) String.Join("|", r.Cells.Cast(Of DataGridViewCell).Select(Function(c) c.Value))).ToArray()
+    End Function
+
+    ''' <summary>
     ''' Runs a form's private event handler (target, e), or a control's protected On... method (e).
     ''' </summary>
     Public Sub Raise(ByVal target As Object, ByVal method As String, ByVal e As EventArgs)
