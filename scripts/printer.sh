@@ -1,6 +1,6 @@
 #!/usr/bin/env bash
-# The printer stand-in: Debian's cups with printer-driver-cups-pdf as the default queue "PDF",
-# so that print previews draw and printing writes a PDF into $PRINELIA_PDF_DIR (/tmp/prinelia-pdf).
+# The printer stand-in: Debian's cups with printer-driver-cups-pdf as the default queue "PDF";
+# the queue lets the print preview draw (cups-pdf's output folder: $PRINELIA_PDF_DIR).
 out=${PRINELIA_PDF_DIR:-/tmp/prinelia-pdf}
 mkdir -p "$out" && chmod 1777 "$out"
 sed -i "s|^#\?Out .*|Out $out|; s|^#\?AnonDirName .*|AnonDirName $out|" /etc/cups/cups-pdf.conf

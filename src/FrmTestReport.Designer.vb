@@ -101,7 +101,7 @@ Partial Class FrmTestReport
         Me.DgvTestReport.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DgvTestReport.RowHeadersWidth = 20
         Me.DgvTestReport.AllowUserToAddRows = False
-        Me.DgvTestReport.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {New System.Windows.Forms.DataGridViewTextBoxColumn() With {.HeaderText = "Test", .Name = "Column1"}, New System.Windows.Forms.DataGridViewTextBoxColumn() With {.HeaderText = "Result", .Name = "Column2"}, New System.Windows.Forms.DataGridViewTextBoxColumn() With {.HeaderText = "Status", .Name = "Column3"}, New System.Windows.Forms.DataGridViewTextBoxColumn() With {.HeaderText = "Unit", .Name = "Column4"}, New System.Windows.Forms.DataGridViewTextBoxColumn() With {.HeaderText = "Normal Range", .Name = "Column5"}})
+        Me.DgvTestReport.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {New System.Windows.Forms.DataGridViewTextBoxColumn() With {.HeaderText = "Test", .ReadOnly = True, .Name = "Column1"}, New System.Windows.Forms.DataGridViewTextBoxColumn() With {.HeaderText = "Result", .Name = "Column2"}, New System.Windows.Forms.DataGridViewTextBoxColumn() With {.HeaderText = "Status", .ReadOnly = True, .Name = "Column3"}, New System.Windows.Forms.DataGridViewTextBoxColumn() With {.HeaderText = "Unit", .ReadOnly = True, .Name = "Column4"}, New System.Windows.Forms.DataGridViewTextBoxColumn() With {.HeaderText = "Normal Range", .ReadOnly = True, .Name = "Column5"}})
         '
         'BtnSave
         '

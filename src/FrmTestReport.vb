@@ -67,7 +67,7 @@ Public Class FrmTestReport
     Sub opendlc(ByVal r As Integer)
         If DgvTestReport.Rows(r).Cells(0).Value = DLC Then
             rnow = r
-            LabDLC.ShowDialog()
+            LabDLC.Show()
         End If
     End Sub
 

@@ -21,24 +21,27 @@ Public Class TestResultTests
         TestDb.Reset()
         PatientRegistrationTests.AddMasters()
         ClassCommon.execute_query("insert into TblTestMaster(cTest,cRange,nRate,cUnit,nType,nCut,nReport,cSpecimen) values(@p0,'',80,'%',1,10,0,'Blood')", DLC)
-        PatientRegistrationTests.Register("Ram", "Dr A", Now, "", "CBC", "SUGAR", DLC)
+        PatientRegistrationTests.Register("Ram", "Dr A", Now, "", DLC, "CBC", "SUGAR")
         Dim report As FrmTestReport = Global.PrineLia.My.MyProject.Forms.FrmTestReport
         report.Show()
         report.TxtRctNo.Text = "1"
         report.BtnLoad.PerformClick()
         Assert.Equal("Ram", report.TxtName.Text)
         Assert.Equal(3, report.DgvTestReport.Rows.Count)
-        Assert.Equal("mg/dl", report.DgvTestReport.Rows(1).Cells(3).Value)
-        Assert.Equal("70-110", report.DgvTestReport.Rows(1).Cells(4).Value)
-        TypeResult(report, 0, "Normal")
-        TypeResult(report, 1, "95")
-        Assert.Equal("Done", report.DgvTestReport.Rows(1).Cells(2).Value)
+        Assert.Equal("mg/dl", report.DgvTestReport.Rows(2).Cells(3).Value)
+        Assert.Equal("70-110", report.DgvTestReport.Rows(2).Cells(4).Value)
+        TypeResult(report, 1, "Normal")
+        TypeResult(report, 2, "95")
+        Assert.Equal("Done", report.DgvTestReport.Rows(2).Cells(2).Value)
 
-        rnow = 2
+        ' Only Result is typed, so a double-click on the DLC row, also the first one, opens the entry.
+        report.DgvTestReport.CurrentCell = report.DgvTestReport.Rows(0).Cells(0)
+        Assert.False(report.DgvTestReport.BeginEdit(False))
         Dim entry As LabDLC = Global.PrineLia.My.MyProject.Forms.LabDLC
-        entry.Show()
-        Assert.Equal("", entry.TextBox1.Text)
         Using d As New Dialogs
+            Raise(report.DgvTestReport, "OnCellDoubleClick", New DataGridViewCellEventArgs(0, 0))
+            Assert.True(entry.Visible)
+            Assert.Equal("", entry.TextBox1.Text)
             EnterDlc(entry, "60", "30", "5", "4", "0")
             Assert.Equal({"CHECK THE VALUES !!"}, d.Texts)
         End Using
@@ -47,7 +50,8 @@ Public Class TestResultTests
         EnterDlc(entry, "60", "30", "5", "4", "1")
         Assert.Equal(1, DLCS)
         Assert.False(entry.Visible)
-        Assert.Equal("Done", report.DgvTestReport.Rows(2).Cells(2).Value)
+        Assert.True(report.Enabled)
+        Assert.Equal("Done", report.DgvTestReport.Rows(0).Cells(2).Value)
 
         Using d As New Dialogs
             report.BtnSave.PerformClick()
@@ -59,8 +63,8 @@ Public Class TestResultTests
 
         report.BtnLoad.PerformClick()
         Assert.Equal(0, DLCS)
-        Assert.Equal("95", report.DgvTestReport.Rows(1).Cells(1).Value)
-        Assert.Equal("60", report.DgvTestReport.Rows(2).Cells(1).Value)
+        Assert.Equal("95", report.DgvTestReport.Rows(2).Cells(1).Value)
+        Assert.Equal("60", report.DgvTestReport.Rows(0).Cells(1).Value)
         Assert.True(report.DgvTestReport.Rows.Cast(Of DataGridViewRow).All(Function(r) r.Cells(2).Value = "Done"))
 
         Using d As New Dialogs
