@@ -344,7 +344,7 @@ Module SqlServer
                 declared = reader.GetDataTypeName(i)
             Catch ex As Exception
             End Try
-            If declared.ToUpperInvariant() = "INTEGER" Or declared.ToUpperInvariant() = "REAL" Or declared.ToUpperInvariant() = "TEXT" Or declared.ToUpperInvariant() = "BLOB" Then declared = ""
+            If {"INTEGER", "REAL", "TEXT", "BLOB"}.Contains(declared.ToUpperInvariant()) Then declared = ""
             kinds(i) = ColumnKind(declared, rows, i)
             For Each row In rows
                 row(i) = Convert(row(i), kinds(i))
