@@ -18,12 +18,15 @@ Public Class ClassCommon
             con.Open()
             cmd.CommandText = sql
 
-            Dim ss As New SqlDataAdapter(sql, con)
             Dim Dt As New DataTable
-            ss.Fill(Dt)
+            Using ss As New SqlDataAdapter(sql, con)
+                ss.Fill(Dt)
+            End Using
             Return Dt
         Catch ex As Exception
-
+            Throw
+        Finally
+            con.Close()
         End Try
     End Function
     Public Shared Function execute_query(ByVal sql As String)
@@ -36,7 +39,9 @@ Public Class ClassCommon
             i = cmd.ExecuteNonQuery()
             con.Close()
         Catch ex As Exception
-
+            Throw
+        Finally
+            con.Close()
         End Try
         Return i
     End Function
@@ -46,17 +51,24 @@ Public Class ClassCommon
     Public Shared Function return_dt(ByVal sql As String, ByVal ParamArray values() As Object) As DataTable
         con.Close()
         con.Open()
-        Dim Dt As New DataTable
-        Dim ss As New SqlDataAdapter(WithValues(sql, values))
-        ss.Fill(Dt)
-        Return Dt
+        Try
+            Dim Dt As New DataTable
+            Using ss As New SqlDataAdapter(WithValues(sql, values))
+                ss.Fill(Dt)
+            End Using
+            Return Dt
+        Finally
+            con.Close()
+        End Try
     End Function
     Public Shared Function execute_query(ByVal sql As String, ByVal ParamArray values() As Object) As Integer
         con.Close()
         con.Open()
-        Dim i As Integer = WithValues(sql, values).ExecuteNonQuery()
-        con.Close()
-        Return i
+        Try
+            Return WithValues(sql, values).ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
     End Function
     Private Shared Function WithValues(ByVal sql As String, ByVal values() As Object) As SqlCommand
         Dim c As New SqlCommand(sql, con)
@@ -83,16 +95,15 @@ Public Class ClassCommon
         End While
 
     End Sub
+    Private Shared objRnd As New Random
     Public Shared Function GenerateRandomInteger(ByVal intMin As Integer, ByVal intMax As Integer) As Integer
-        Dim objRnd As New Random
         Return objRnd.Next(intMin, intMax)
     End Function
     Public Shared Function GenerateRandomString(ByVal intLenghtOfString As Integer) As String
         Dim strCharacter As Char
-        Dim objRnd As New Random
         Dim sbRandomString As New Text.StringBuilder
-        For intCount As Integer = 0 To intLenghtOfString
-            strCharacter = Convert.ToChar(Convert.ToInt32(26 * objRnd.NextDouble) + 65)
+        For intCount As Integer = 0 To intLenghtOfString - 1
+            strCharacter = Convert.ToChar(Convert.ToInt32(Math.Floor(26 * objRnd.NextDouble)) + 65)
             sbRandomString.Append(strCharacter)
         Next
         Return (sbRandomString.ToString())
@@ -118,12 +129,12 @@ Public Class ClassCommon
         Dim DA As Integer = dy.DayOfYear
         If Yr > 2012 Then
             l = 0
-            For s = 2013 To Yr
+            For s = 2012 To Yr - 1
                 Dim x As Double = 0
-                x = (Yr / 4)
+                x = (s / 4)
                 Dim y2 As Integer = 0
                 Dim c As Double = 0
-                y2 = x
+                y2 = Math.Floor(x)
                 c = y2
                 If y2 < x Then
                     l = l + 365
@@ -137,10 +148,10 @@ Public Class ClassCommon
             Dim c As Integer = 0
             For s = Yr To 2011
                 Dim x As Double = 0
-                x = (Yr / 4)
+                x = (s / 4)
                 Dim y2 As Integer = 0
                 Dim cc As Double = 0
-                y2 = x
+                y2 = Math.Floor(x)
                 cc = y2
                 If y2 < x Then
                     c = c - 365
@@ -162,7 +173,7 @@ Public Class ClassCommon
 
 
         objApp.Visible = True
-        objApp.SheetsInNewWorkbook = 10
+        objApp.SheetsInNewWorkbook = Math.Max(10, dgv.Rows.Count \ 995 + 1)
 
 
         objApp.Workbooks.Add() ' create workbook

@@ -56,12 +56,12 @@ Module Common
             Case Is < 20 : Return nums(Number) & " "
             ' 42 gives tens(4) and nums(2): "Forty Two ".
             Case 20 To 99 : Return tens(Number \ 10) & " " & WriteNumber(Number Mod 10, Level + 1)
-            Case 100 To 999 : Return nums(Number \ 100) & " Hundred " & IIf(Number Mod 1000 = 0, "and ", "") & WriteNumber(Number Mod 100, Level + 1)
+            Case 100 To 999 : Return nums(Number \ 100) & " Hundred " & IIf(Number Mod 100 = 0, "", "and ") & WriteNumber(Number Mod 100, Level + 1)
             Case 1000 To 999999 : Return WriteNumber(Number \ 1000, Level + 1) & "Thousand " & IIf(Number Mod 1000 = 0, "", " ") & WriteNumber(Number Mod 1000, Level + 1)
             ' Millions reach 999,999 here, so 1,000,000,000 reads "One Thousand Million ".
             Case 1000000 To 999999999999 : Return WriteNumber(Number \ 1000000, Level + 1) & "Million " & IIf(Number Mod 1000000.0 = 0, "", " ") & WriteNumber(Number Mod 1000000.0, Level + 1)
             ' Billion here means 1,000,000,000,000.
-            Case Is >= 1000000000000 : Return WriteNumber(Number \ 1000000000000, Level + 1) & "Billion " & IIf(Number Mod 1000000000000.0 = 0, "", " ") & WriteNumber(Number Mod 1000000000000.0, Level + 1)
+            Case Is >= 1000000000000 : Return WriteNumber(Number \ 1000000000000, Level + 1) & "Billion " & IIf(Number Mod 1000000000000 = 0, "", " ") & WriteNumber(Number Mod 1000000000000, Level + 1)
             Case Else : Return ""
         End Select
     End Function

@@ -30,9 +30,10 @@ Public Class FrmCultureChamical
     End Function
     Public Sub savedata()
         ' The table is emptied before inserting, so the grid becomes the whole stored list. With
-        ' only the blank row left, the table stays empty and no message shows.
+        ' only the blank row left, the table stays empty and no message shows. The delete and the
+        ' inserts run as one transaction, so a failed insert leaves the stored list as it was.
         Dim qry As String = "delete from TblChemical"
-        ClassCommon.execute_query(qry)
+        Dim batch As String = "set xact_abort on; begin transaction; " & qry
         If DgvChem.Rows.Count > 1 Then
             ' Stops at Count - 2 so the blank new-entry row at the bottom of the grid is never
             ' inserted.
@@ -40,8 +41,11 @@ Public Class FrmCultureChamical
                 qry = "insert into TblChemical (cChemical,cNormal,nsl)values('" & SqlText(DgvChem.Rows(i).Cells(1).Value) & "','" & _
                        SqlText(DgvChem.Rows(i).Cells(2).Value) & "','" & SqlText(DgvChem.Rows(i).Cells(0).Value) & "')"
 
-                ClassCommon.execute_query(qry)
+                batch = batch & "; " & qry
             Next
+        End If
+        ClassCommon.execute_query(batch & "; commit transaction")
+        If DgvChem.Rows.Count > 1 Then
             MsgBox("Value Updated Successfully!!")
             filgrid()
         End If
@@ -56,6 +60,7 @@ Public Class FrmCultureChamical
         For j As Integer = 0 To DgvChem.Rows.Count - 2
             DgvChem.Rows(j).Cells(0).Value = j + 1
         Next
+        If e.RowIndex < 0 Then Exit Sub
         row = e.RowIndex
         col = e.ColumnIndex
     End Sub

@@ -161,8 +161,12 @@ Public Class FrmTestName
         resetdata()
     End Sub
     Private Sub DgvTestReport_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DgvTestReport.CellContentClick
+        If e.RowIndex < 0 Then Exit Sub
         row = e.RowIndex
         col = e.ColumnIndex
+        index1 = Convert.ToString(DgvTestReport.Rows(row).Cells(0).Value)
+        index2 = Convert.ToString(DgvTestReport.Rows(row).Cells(1).Value)
+        index3 = Convert.ToString(DgvTestReport.Rows(row).Cells(3).Value)
         CmbTestName.Text = index1
         TxtNormal.Text = index2
         TxtCost.Text = index3

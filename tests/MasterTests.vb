@@ -46,6 +46,8 @@ Public Class MasterTests
         End Using
         Dim dt As DataTable = ClassCommon.return_dt("select nType,cRange,nRate,nCut,nReport from TblTestMaster order by nType")
         Assert.Equal({"1|new range|350|60|0", "3|5-40|350|60|0"}, dt.Rows.Cast(Of DataRow).Select(Function(r) String.Join("|", r.ItemArray)))
+        Raise(form.DgvTestReport, "OnCellContentClick", New DataGridViewCellEventArgs(0, 1))
+        Assert.Equal({"LFT", "5-40", "350"}, {form.CmbTestName.Text, form.TxtNormal.Text, form.TxtCost.Text})
         Using d As New Dialogs
             form.CmbTestName.Text = "LFT"
             form.TlsDelete.PerformClick()
@@ -71,6 +73,8 @@ Public Class MasterTests
         End Using
         Dim dt As DataTable = ClassCommon.return_dt("select nType,nRate,nCut,cSpecimen from TblTestMaster")
         Assert.Equal({"2|450|80|Urine"}, dt.Rows.Cast(Of DataRow).Select(Function(r) String.Join("|", r.ItemArray)))
+        Raise(form.DgvTestReport, "OnCellContentClick", New DataGridViewCellEventArgs(0, 0))
+        Assert.Equal({"URINE CULTURE", "Urine", "450"}, {form.CmbTestName.Text, form.CmbSpecimen.Text, form.TxtCost.Text})
         Using d As New Dialogs
             form.CmbTestName.Text = "URINE CULTURE"
             form.TlsDelete.PerformClick()
@@ -87,6 +91,7 @@ Public Class MasterTests
         form.DgvChem.Rows.Add("", "Amikacin", "")
         form.DgvChem.Rows.Add("", "Ceftriaxone", "")
         Raise(form.DgvChem, "OnCellClick", New DataGridViewCellEventArgs(2, 0))
+        Raise(form, "DgvChem_CellContentClick", New DataGridViewCellEventArgs(2, -1))
         Raise(form.DgvChem, "OnKeyDown", New KeyEventArgs(Keys.F1))
         Raise(form.DgvChem, "OnCellClick", New DataGridViewCellEventArgs(2, 1))
         Raise(form.DgvChem, "OnKeyDown", New KeyEventArgs(Keys.F6))
@@ -94,6 +99,13 @@ Public Class MasterTests
             form.Button1.PerformClick()
         End Using
         Dim dt As DataTable = ClassCommon.return_dt("select nsl,cChemical,cNormal from TblChemical order by nsl")
+        Assert.Equal({"1|Amikacin|R", "2|Ceftriaxone|IMS"}, dt.Rows.Cast(Of DataRow).Select(Function(r) String.Join("|", r.ItemArray)))
+        form.DgvChem.Rows(1).Cells(2).Value = New String("S"c, 60)
+        Using d As New Dialogs
+            Assert.ThrowsAny(Of Exception)(Sub() form.Button1.PerformClick())
+            Assert.Empty(d.Texts)
+        End Using
+        dt = ClassCommon.return_dt("select nsl,cChemical,cNormal from TblChemical order by nsl")
         Assert.Equal({"1|Amikacin|R", "2|Ceftriaxone|IMS"}, dt.Rows.Cast(Of DataRow).Select(Function(r) String.Join("|", r.ItemArray)))
         form.Close()
     End Sub

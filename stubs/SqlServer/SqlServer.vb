@@ -24,7 +24,8 @@ Module SqlServer
         db = New SqliteConnection("Data Source=" & file)
         db.Open()
         If isNew Then
-            Using c As New SqliteCommand(IO.File.ReadAllText(schema), db)
+            ' A text column refuses a longer value, as SQL Server does.
+            Using c As New SqliteCommand(Regex.Replace(IO.File.ReadAllText(schema), "(\w+) nvarchar\((\d+)\)", "$1 nvarchar($2) check(length($1) <= $2)"), db)
                 c.ExecuteNonQuery()
             End Using
         End If
@@ -246,13 +247,15 @@ Module SqlServer
     End Function
 
     ''' <summary>
-    ''' Runs the T-SQL on SQLite after translating what SQLite lacks (isnull, truncate table). Each
+    ''' Runs the T-SQL on SQLite after translating what SQLite lacks (isnull, truncate table, set
+    ''' xact_abort on); an error rolls back the transaction that the batch opened. Each
     ''' result set goes back as COLMETADATA, ROWs and DONE; statements that return no rows as one
     ''' DONE with the rows affected.
     ''' </summary>
     Function Execute(ByVal sql As String, ByVal values As List(Of KeyValuePair(Of String, Object))) As Byte()
         sql = Regex.Replace(sql, "\btruncate\s+table\b", "delete from", RegexOptions.IgnoreCase)
         sql = Regex.Replace(sql, "\bisnull\s*\(", "ifnull(", RegexOptions.IgnoreCase)
+        sql = Regex.Replace(sql, "\bset\s+xact_abort\s+on\s*;?", "", RegexOptions.IgnoreCase)
         Dim w As New MemoryStream
         Dim dones As New List(Of Integer)
         Try
@@ -279,6 +282,13 @@ Module SqlServer
                 End Using
             End SyncLock
         Catch ex As Exception
+            SyncLock db
+                If SQLitePCL.raw.sqlite3_get_autocommit(db.Handle) = 0 Then
+                    Using c As New SqliteCommand("rollback", db)
+                        c.ExecuteNonQuery()
+                    End Using
+                End If
+            End SyncLock
             Return ErrorReply(ex.Message)
         End Try
         ' Every DONE but the last gets DONE_MORE (0x01).
