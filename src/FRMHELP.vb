@@ -62,7 +62,7 @@ Public Class FRMHELP
         ElseIf e.Node.Text.Equals("Seminal Fluid") Then
             tv()
         ElseIf e.Node.Text.Equals("Urine") Then
-            tq()
+            tw()
         ElseIf e.Node.Text.Equals("Stool") Then
             tx()
         ElseIf e.Node.Text.Equals("Bone Marrow") Then
@@ -159,7 +159,7 @@ Public Class FRMHELP
         ElseIf e.Node.Text.Equals("Seminal Fluid") Then
             tv()
         ElseIf e.Node.Text.Equals("Urine") Then
-            tq()
+            tw()
         ElseIf e.Node.Text.Equals("Stool") Then
             tx()
         ElseIf e.Node.Text.Equals("Bone Marrow") Then
@@ -270,7 +270,7 @@ Public Class FRMHELP
         rtb1.AppendText("Alt + R                Reports (menu)" + Chr(13) + Chr(10))
         ' RichTextBox shows "&" as a plain character and does not treat it as an access-key
         ' marker, so the label appears with the ampersand.
-        rtb1.AppendText("         F9              Pathological &Bill Report" + Chr(13) + Chr(10))
+        rtb1.AppendText("         F8              Pathological &Bill Report" + Chr(13) + Chr(10))
         rtb1.AppendText("         F7              Patho Counter" + Chr(13) + Chr(10))
         rtb1.AppendText(Chr(13) + Chr(10))
         rtb1.AppendText("Alt + U                User (menu)" + Chr(13) + Chr(10))
@@ -401,8 +401,7 @@ Public Class FRMHELP
         rtb1.AppendText("After Loging Successfully you will be redirected to the main interface of the software." + Chr(13) + Chr(10))
     End Sub
     ''' <summary>
-    ''' Called from two branches in each handler, "Tests" and "Urine", so any text written here
-    ''' shows under both topics.
+    ''' Page for "Tests".
     ''' </summary>
     Sub tq()
         rtb1.Clear()

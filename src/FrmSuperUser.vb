@@ -16,7 +16,7 @@ Public Class FrmSuperUser
 
     Private Sub BtnSv_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnSv.Click
         Dim sql As String
-        If txtNewPassword.Text = txtRNewPassword.Text Then
+        If txtNewPassword.Text <> "" And txtNewPassword.Text = txtRNewPassword.Text Then
             sql = "Update tblUID set cPassword='" & ipsw & "' where cID='" & iuid & "'"
             ClassCommon.execute_query(sql)
             MsgBox("Password Change Successfully")

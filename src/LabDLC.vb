@@ -5,7 +5,7 @@ Public Class LabDLC
         If TextBox1.Text = "" Then
             NEU = 0
         Else
-            NEU = CDbl(TextBox1.Text)
+            NEU = Val(TextBox1.Text)
         End If
         ' Absolute count is percent of the total count, e.g. 60 % with TLC 8000 gives 4800. TLC is
         ' read as it stands now, so a later TLC change does not update this box.
@@ -40,7 +40,7 @@ Public Class LabDLC
         If TextBox2.Text = "" Then
             LYM = 0
         Else
-            LYM = CDbl(TextBox2.Text)
+            LYM = Val(TextBox2.Text)
         End If
         LYMABS = LYM * TLC / 100
         TextBox7.Text = LYMABS
@@ -50,7 +50,7 @@ Public Class LabDLC
         If TextBox3.Text = "" Then
             MON = 0
         Else
-            MON = CDbl(TextBox3.Text)
+            MON = Val(TextBox3.Text)
         End If
         MONABS = MON * TLC / 100
         TextBox8.Text = MONABS
@@ -60,7 +60,7 @@ Public Class LabDLC
         If TextBox4.Text = "" Then
             EOS = 0
         Else
-            EOS = CDbl(TextBox4.Text)
+            EOS = Val(TextBox4.Text)
         End If
         EOSABS = EOS * TLC / 100
         TextBox9.Text = EOSABS
@@ -70,14 +70,14 @@ Public Class LabDLC
         If TextBox5.Text = "" Then
             BAS = 0
         Else
-            BAS = CDbl(TextBox5.Text)
+            BAS = Val(TextBox5.Text)
         End If
         BASABS = BAS * TLC / 100
         TextBox10.Text = BASABS
     End Sub
     ''' <summary>
-    ''' Recomputes all five rows from the boxes and accepts only when the percentages sum to exactly
-    ''' 100. Then it sets DLCS to 1 and hides the form rather than closing it. Otherwise the form
+    ''' Recomputes all five rows from the boxes and accepts only when the percentages sum to 100,
+    ''' to six decimal places. Then it sets DLCS to 1 and hides the form rather than closing it. Otherwise the form
     ''' stays open with a message.
     ''' </summary>
     Private Sub check()
@@ -86,8 +86,8 @@ Public Class LabDLC
             TextBox1.Text = 0
             NEU = 0
         Else
-            ' CDbl throws on text that is not a number.
-            NEU = CDbl(TextBox1.Text)
+            ' Val reads the number the text starts with, and 0 when there is none.
+            NEU = Val(TextBox1.Text)
         End If
         NEUABS = NEU * TLC / 100
         TextBox6.Text = NEUABS
@@ -96,7 +96,7 @@ Public Class LabDLC
             TextBox2.Text = 0
             LYM = 0
         Else
-            LYM = CDbl(TextBox2.Text)
+            LYM = Val(TextBox2.Text)
         End If
         LYMABS = LYM * TLC / 100
         TextBox7.Text = LYMABS
@@ -105,7 +105,7 @@ Public Class LabDLC
             TextBox3.Text = 0
             MON = 0
         Else
-            MON = CDbl(TextBox3.Text)
+            MON = Val(TextBox3.Text)
         End If
         MONABS = MON * TLC / 100
         TextBox8.Text = MONABS
@@ -114,7 +114,7 @@ Public Class LabDLC
             TextBox4.Text = 0
             EOS = 0
         Else
-            EOS = CDbl(TextBox4.Text)
+            EOS = Val(TextBox4.Text)
         End If
         EOSABS = EOS * TLC / 100
         TextBox9.Text = EOSABS
@@ -123,14 +123,14 @@ Public Class LabDLC
             TextBox5.Text = 0
             BAS = 0
         Else
-            BAS = CDbl(TextBox5.Text)
+            BAS = Val(TextBox5.Text)
         End If
         BASABS = BAS * TLC / 100
         TextBox10.Text = BASABS
 
         Dim total As Double
         total = NEU + LYM + MON + EOS + BAS
-        If total = 100 Then
+        If Math.Round(total, 6) = 100 Then
             DLCS = 1
             Me.Hide()
         Else
@@ -184,8 +184,8 @@ Public Class LabDLC
     End Sub
     Private Sub TextBox5_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TextBox5.KeyDown
         If e.KeyCode = Keys.Enter Then
-            FrmTestReport.DgvTestReport.Rows(rnow).Cells(2).Value = "Done"
             check()
+            If DLCS = 1 Then FrmTestReport.DgvTestReport.Rows(rnow).Cells(2).Value = "Done"
         End If
         If e.KeyCode = Keys.Escape Then
             DLCS = 0

@@ -112,6 +112,9 @@ Public Class FrmPathTestCount
         & "' and intj<='" & dateTo _
         & "' and cTestName='" & Replace(CmbTest.Text, "'", "''") & "' and nok=1 order by intj asc"
         dt = ClassCommon.return_dt(strSql)
+        ' A run that finds no entries shows 0 and 0, not the totals of the run before.
+        TextBox1.Text = 0
+        TextBox2.Text = 0
         If dt.Rows.Count > 0 Then
             If dt.Rows.Count > 0 Then
                 For i As Integer = 0 To dt.Rows.Count - 1

@@ -26,6 +26,11 @@ Public Class CounterAndSuperUserTests
         Dim form As New FrmSuperUser
         form.Show()
         Using d As New Dialogs
+            form.BtnSv.PerformClick()
+            Assert.Equal({"New Password and Re-Entered Password does not matches"}, d.Texts)
+        End Using
+        Assert.Equal(ClassCommon.MD5Encrypt("admin123"), ClassCommon.return_dt("select cPassword from TblUID where cID=@p0", ClassCommon.MD5Encrypt("labadmin")).Rows(0)(0))
+        Using d As New Dialogs
             form.txtNewPassword.Text = "fresh"
             form.txtRNewPassword.Text = "fresh"
             form.BtnSv.PerformClick()

@@ -53,6 +53,9 @@ Public Class PatientRegistrationTests
         Assert.Equal(1, counter.DgVPathTest.Rows(0).Cells(2).Value)
         Assert.Equal(200, counter.DgVPathTest.Rows(0).Cells(4).Value)
         Assert.Equal("200", counter.TextBox1.Text)
+        counter.CmbTest.Text = "ESR"
+        counter.Button1.PerformClick()
+        Assert.Equal({"0", "0"}, {counter.TextBox1.Text, counter.TextBox2.Text})
         counter.Close()
 
         Dim payment As New FrmMTVMotivatorPayment

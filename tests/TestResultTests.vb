@@ -42,7 +42,7 @@ Public Class TestResultTests
             Raise(report.DgvTestReport, "OnCellDoubleClick", New DataGridViewCellEventArgs(0, 0))
             Assert.True(entry.Visible)
             Assert.Equal("", entry.TextBox1.Text)
-            EnterDlc(entry, "60", "30", "5", "4", "0")
+            EnterDlc(entry, "60", "30", "5", "4", "x")
             Assert.Equal({"CHECK THE VALUES !!"}, d.Texts)
         End Using
         Assert.Equal(0, DLCS)
