@@ -21,7 +21,10 @@ Public Class FrmMTVCreateRefferalDoc
         dt = return_dt(query)
 
         If dt.Rows.Count > 0 Then
-            MsgBox("Already Created")
+            ' A name already there takes the typed From as its update.
+            execute_query("update TblDoc set cFrom=@p0 where cDocName=@p1", TxtFrom.Text, CmbName.Text)
+            MsgBox("Updated Successfully")
+            Loadgridview()
         Else
             ' rid must be refreshed right before the insert, since it holds the ID written into
             ' the new row.
@@ -124,9 +127,14 @@ Public Class FrmMTVCreateRefferalDoc
         Dim q As String
 
         q = "delete from TblDoc where nDocId='" & Replace(TxtId.Text, "'", "''") & "'"
-        execute_query(q)
-
-        MsgBox("Deleted Successfully !")
+        If execute_query(q) > 0 Then
+            MsgBox("Deleted Successfully !")
+        Else
+            MsgBox("No Doctor With This ID !")
+        End If
+        ' Unbound first, so a grid left with no doctor shows none.
+        DgvDoc.DataSource = Nothing
+        Loadgridview()
 
     End Sub
 

@@ -106,28 +106,28 @@ Public Class FrmMTVMatrixReport
                             ditest = dtinner.Rows(0)(2)
                             ditot = ditot + ditest
                             cuttest = 0
+                            cuttotal = 0
                             ' Rcpt Total (cell 6) is the running sum of each receipt's first
                             ' nNetPayable, so 500 and 300 give 800.
                             cintest = ditot
                             For j = 0 To dtinner.Rows.Count - 1
                                 ' The cut is looked up by test name. A name with no TblTestMaster
-                                ' row adds the last cut found for this receipt again, or 0 if none
-                                ' was found yet.
+                                ' row adds nothing.
                                 Dim cutsql As String = "select nCut from TblTestMaster where cTest='" & SqlText(dtinner.Rows(j)(0)) & "'"
                                 Dim dtcut As DataTable = ClassCommon.return_dt(cutsql)
                                 If dtcut.Rows.Count > 0 Then
                                     cuttest = dtcut.Rows(0)(0)
+                                    cuttotal = cuttotal + cuttest
                                 End If
-                                cuttotal = cuttotal + cuttest
                             Next
                             ' The discount is taken once per receipt, not per test, and a negative
-                            ' result is clamped to 0. For a motivator's first receipt, cuts 150 +
-                            ' 100 with discount 60 give 190, and with discount 300 give 0.
+                            ' result is clamped to 0 for that receipt alone, as settlement books it.
+                            ' Cuts 150 + 100 with discount 60 give 190, and with discount 300 give 0.
                             cuttotal = cuttotal - discttotal
                             If cuttotal < 0 Then
                                 cuttotal = 0
                             End If
-                            cintotal = cuttotal
+                            cintotal = cintotal + cuttotal
                         End If
                     Next
                 End If
@@ -201,19 +201,20 @@ Public Class FrmMTVMatrixReport
                         If dtinner.Rows.Count > 0 Then
                             discttotal = dtinner.Rows(0)(1)
                             cuttest = 0
+                            cuttotal = 0
                             For j = 0 To dtinner.Rows.Count - 1
                                 Dim cutsql As String = "select nCut from TblTestMaster where cTest='" & SqlText(dtinner.Rows(j)(0)) & "'"
                                 Dim dtcut As DataTable = ClassCommon.return_dt(cutsql)
                                 If dtcut.Rows.Count > 0 Then
                                     cuttest = dtcut.Rows(0)(0)
+                                    cuttotal = cuttotal + cuttest
                                 End If
-                                cuttotal = cuttotal + cuttest
                             Next
                             cuttotal = cuttotal - discttotal
                             If cuttotal < 0 Then
                                 cuttotal = 0
                             End If
-                            cintotal = cuttotal
+                            cintotal = cintotal + cuttotal
                         End If
                     Next
                 End If
@@ -262,15 +263,16 @@ Public Class FrmMTVMatrixReport
                         dittotaled = dittotaled + dittotal
                         dittotal = 0
                         ditest = 0
+                        zeroreporttotal = zeroreporttotal + dittotaled
                         DgvRefferalReport3.Rows(bn).Cells(5).Value = zeroreporttotal
                         dittotaled = 0
                         cntestcut = 0
                         dittotal = 0
                         cntotal = 0
-                        zeroreporttotal = 0
                         dittotaled = 0
                     Next
                 End If
+                zeroreporttotal = 0
             Next
         End If
 

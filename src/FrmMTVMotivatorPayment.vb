@@ -137,8 +137,8 @@ Public Class FrmMTVMotivatorPayment
                     dt1 = return_dt(Str)
                     If dt1.Rows.Count > 0 Then
                         stc = dt1.Rows(0)(0)
+                        TCt = TCt + stc
                     End If
-                    TCt = TCt + stc
                 Next
                 ' Commission is the sum of the test cuts, less the receipt's discount and the
                 ' typed reduction, and never below zero. Example: cuts 200 and 150, discount 50
@@ -230,12 +230,12 @@ Public Class FrmMTVMotivatorPayment
             rid = dt.Rows(0)(0)
         End If
     End Sub
-    Sub SaveData()
+    Function SaveData() As Boolean
 
         ' Rows.Count below 2 means only the blank new-entry row is present.
         If CmbRefferedBy.Text = "" Or DgvAmtDetls.Rows.Count < 2 Or TxtAmtPayable.Text = "" Or TxtAmtPayable.Text = "0" Then
             MsgBox("Some fields are not filled properly")
-            Exit Sub
+            Return False
         End If
 
 
@@ -249,7 +249,7 @@ Public Class FrmMTVMotivatorPayment
             execute_query(Str)
             ' Stamping nMot with the date marks the receipt paid, so LoadDoc and LoadMrMotive stop
             ' offering it. The nMot='0' filter leaves receipts that are already paid untouched.
-            Str1 = "update TblPatientTestentry set nMot='" & CalDate(Now.Date) & "' where nTestId='" & SqlText(DgvAmtDetls.Rows(i).Cells(0).Value) & "' and nMot='0'   and cRefferedBy='" & SqlText(CmbRefferedBy.Text) & "'"
+            Str1 = "update TblPatientTestentry set nMot='" & CalDate(Now.Date) & "' where nTestId='" & SqlText(DgvAmtDetls.Rows(i).Cells(0).Value) & "' and nfiyear='" & SqlText(DgvAmtDetls.Rows(i).Cells(6).Value) & "' and nMot='0'   and cRefferedBy='" & SqlText(CmbRefferedBy.Text) & "'"
             execute_query(Str1)
         Next
         Dim Q As String = ""
@@ -257,14 +257,15 @@ Public Class FrmMTVMotivatorPayment
         Q = "insert into TblMotivatorVoucher(nCRN,nYear,cDate,cPayTo,cReffBy,cNaration,nMRAmtTotal,nDiscountTotal,nMotiveTotal,nTDSTotal,nPayableAmt,nBitActive,intj,intj1,cCancleDate,nHisab,cUID) values('" & rid & "','" & fyear(Now.Date) & "','" & SqlText(TxtDate.Text) & "','" & SqlText(CmbPayTo.Text) & "','" & SqlText(CmbRefferedBy.Text) & "','" & SqlText(TxtNaration.Text) & "','" & SqlText(TxtMrTotal.Text) & "','" & SqlText(TxtDiscountTotal.Text) & "','" & SqlText(TxtMotivTotal.Text) & "','" & SqlText(TxtTDSTotal.Text) & "','" & SqlText(TxtAmtPayable.Text) & "','" & "1" & "','" & CalDate(Now.Date) & "','" & CalDate(Now.Date) & "','" & SqlText(TxtDate.Text) & "','" & "0" & "','" & SqlText(UID) & "')"
         execute_query(Q)
         MsgBox("Values Inserted Successfully !")
-    End Sub
+        Return True
+    End Function
     Private Sub BtnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnSave.Click
-        SaveData()
+        If Not SaveData() Then Exit Sub
         ReadInvoice = False
-        DisplayInvoice()
         ' Writing the number raises TxtCRN_TextChanged, which clears the grid and reloads the
-        ' voucher from the tables by this number and the year box.
+        ' voucher from the tables by this number and the year box; the voucher then prints with it.
         TxtCRN.Text = rid
+        DisplayInvoice()
         BtnReset.Focus()
     End Sub
     Private Sub BtnReset_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnReset.Click
@@ -325,7 +326,7 @@ Public Class FrmMTVMotivatorPayment
         End If
     End Sub
 
-    Private Sub BtnPrint1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnPrint.Click
+    Private Sub BtnPrint1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         ReadInvoice = False
         DisplayInvoice()
     End Sub
@@ -422,7 +423,9 @@ Public Class FrmMTVMotivatorPayment
         CurrentY = CurrentY + invfontheight + 8
 
 
-        g.DrawLine(New Pen(Brushes.Black, 2), CurrentX, CurrentY, rightMargin, CurrentY)
+        Using linePen As New Pen(Brushes.Black, 2)
+            g.DrawLine(linePen, CurrentX, CurrentY, rightMargin, CurrentY)
+        End Using
 
         Dim strng As String = ""
         InvoiceFontHeight = Convert.ToInt32(InvoiceFont.GetHeight(g))
@@ -432,6 +435,10 @@ Public Class FrmMTVMotivatorPayment
 
         strng = "No:  "
         g.DrawString(strng, headfont, BlackBrush, CurrentX, CurrentY)
+
+        CurrentX = leftMargin + 150
+        strng = TxtCRN.Text
+        g.DrawString(strng, InvFont, BlackBrush, CurrentX, CurrentY)
 
         CurrentX = leftMargin + 410
         strng = "Date:  "
@@ -472,10 +479,9 @@ Public Class FrmMTVMotivatorPayment
         If st1.Length > 65 Then
             CurrentY = CurrentY + InvoiceFontHeight + 8
             Dim Z As Integer = 0
-            ' The limit is read once at loop start, and Z moves by the chunk plus one on each
-            ' pass, which still leaves enough passes. A 150-character narration prints as lines of
-            ' 65, 65 and 20.
-            For Z = 0 To st1.Length
+            ' Each pass prints the next 65 characters, until none is left. A 150-character
+            ' narration prints as lines of 65, 65 and 20.
+            Do While st1.Length > 0
                 Dim Arr As Integer
                 If st1.Length > 65 Then
                     Arr = 65
@@ -489,7 +495,7 @@ Public Class FrmMTVMotivatorPayment
 
                 CurrentY += InvoiceFontHeight
                 st1 = st1.Remove(0, Arr)
-            Next
+            Loop
         Else
             CurrentY = CurrentY + InvoiceFontHeight + 8
             g.DrawString(st1, InvoiceFont, BlackBrush, CurrentX, CurrentY)
@@ -498,7 +504,7 @@ Public Class FrmMTVMotivatorPayment
 
         CurrentY = CurrentY + invfontheight + 8
 
-        g.DrawLine(New Pen(Brushes.Black), leftMargin, CurrentY, rightMargin, CurrentY)
+        g.DrawLine(Pens.Black, leftMargin, CurrentY, rightMargin, CurrentY)
 
 
         CurrentX = leftMargin
@@ -520,7 +526,7 @@ Public Class FrmMTVMotivatorPayment
 
 
         CurrentY = CurrentY + InvoiceFontHeight + 8
-        g.DrawLine(New Pen(Brushes.Black), leftMargin, CurrentY, rightMargin, CurrentY)
+        g.DrawLine(Pens.Black, leftMargin, CurrentY, rightMargin, CurrentY)
 
         CurrentY = CurrentY + InvoiceFontHeight + 38
 

@@ -61,18 +61,19 @@ Public Class FrmMtvVoucherReport
     End Sub
     Sub calgrid()
 
-        Dim AcAmt, totalCash As Integer
+        Dim AcAmt, totalCash As Double
 
         AcAmt = 0
         totalCash = 0
 
 
-        ' Only the placeholder row means no data, and the previous total is left in TxtTotal.
+        ' Only the placeholder row means no data, and the total shows 0.
+        TxtTotal.Text = totalCash
         If DgvAcExpReport.Rows.Count > 1 Then
 
 
             For i As Integer = 0 To DgvAcExpReport.Rows.Count - 2
-                ' The blank row reads as 0. Amounts are held as Integer, so 12.5 becomes 12.
+                ' The blank row reads as 0.
                 AcAmt = DgvAcExpReport.Rows(i).Cells(5).Value
                 totalCash = totalCash + AcAmt
             Next
@@ -99,6 +100,7 @@ Public Class FrmMtvVoucherReport
         DtDtae.Value = Now
         DtTo.Value = Now
         DgvAcExpReport.Rows.Clear()
+        TxtTotal.Text = ""
     End Sub
 
     Private Sub BtnReset_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnReset.Click

@@ -121,9 +121,11 @@ Public Class MasterTests
             form.BtnAdUpdt.PerformClick()
             form.CmbName.Text = "Dr B"
             form.BtnAdUpdt.PerformClick()
+            form.TxtFrom.Text = "City"
             form.BtnAdUpdt.PerformClick()
-            Assert.Equal({"Inserted Successfully", "Inserted Successfully", "Already Created"}, d.Texts)
+            Assert.Equal({"Inserted Successfully", "Inserted Successfully", "Updated Successfully"}, d.Texts)
         End Using
+        Assert.Equal({"1|Dr A|Town", "2|Dr B|City"}, Grid(form.DgvDoc))
         Assert.Equal("2", form.TxtId.Text)
         form.TxtId.Text = "1"
         Assert.Equal("Dr A", form.CmbName.Text)
@@ -131,8 +133,11 @@ Public Class MasterTests
         Assert.Equal("2", form.TxtId.Text)
         Using d As New Dialogs
             form.TlsDelete.PerformClick()
+            form.TlsDelete.PerformClick()
+            Assert.Equal({"Deleted Successfully !", "No Doctor With This ID !"}, d.Texts)
         End Using
         Assert.Equal({"Dr A"}, ClassCommon.return_dt("select cDocName from TblDoc").Rows.Cast(Of DataRow).Select(Function(r) CStr(r(0))))
+        Assert.Equal({"1|Dr A|Town"}, Grid(form.DgvDoc))
         form.Close()
     End Sub
 End Class

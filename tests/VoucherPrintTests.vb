@@ -2,13 +2,7 @@ Imports System.Drawing
 Imports System.Drawing.Printing
 
 Public Class VoucherPrintTests
-    <Fact>
-    Public Sub VoucherPageDrawsOnThePdfQueue()
-        TestDb.Reset()
-        Dim payment As New FrmMTVMotivatorPayment
-        payment.Show()
-        payment.TxtMotivTotal.Text = "270"
-        payment.TxtTDSTotal.Text = "27"
+    Private Shared Function DarkPixels(ByVal payment As FrmMTVMotivatorPayment) As Integer
         Dim preview As New PreviewPrintController
         payment.prnDocument.PrintController = preview
         payment.prnDocument.Print()
@@ -19,7 +13,22 @@ Public Class VoucherPrintTests
                 If page.GetPixel(x, y).GetBrightness() < 0.5 Then dark += 1
             Next
         Next
+        Return dark
+    End Function
+
+    <Fact>
+    Public Sub VoucherPageDrawsOnThePdfQueueWithItsNumber()
+        TestDb.Reset()
+        Dim payment As New FrmMTVMotivatorPayment
+        payment.Show()
+        payment.TxtMotivTotal.Text = "270"
+        payment.TxtTDSTotal.Text = "27"
+        Dim dark As Integer = DarkPixels(payment)
         Assert.True(dark > 500, "dark pixels: " & dark)
+        ' The first page sets the paper that the next ones are drawn on.
+        dark = DarkPixels(payment)
+        payment.TxtCRN.Text = "88888"
+        Assert.True(DarkPixels(payment) > dark, "the voucher number is drawn")
         payment.Close()
     End Sub
 End Class
