@@ -1,7 +1,7 @@
 Public Class FrmCreateCulture
     Public row, col As Integer
     Public index1, index2, index3 As String
-    Private Sub FrmTestName_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub FrmCreateCulture_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' The form loads only when ADM is 1; any other value closes it straight away.
         If ADM = 1 Then
             Call autotestname()

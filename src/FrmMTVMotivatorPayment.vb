@@ -20,10 +20,10 @@ Public Class FrmMTVMotivatorPayment
     Private pfont As New Font("Arial", 8, FontStyle.Regular)
     Dim InvoiceFontHeight As Integer
     Dim invfontheight, headfontheight, hfnthgt As Integer
-    Dim BlueBrush As SolidBrush = New SolidBrush(Color.Black)
+    Dim TitleBrush As SolidBrush = New SolidBrush(Color.Black)
     Dim BlackBrush As SolidBrush = New SolidBrush(Color.Black)
     Dim rid As Integer = 0
-    Private Sub FrmAcMotivatorPayment_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub FrmMTVMotivatorPayment_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' The lists are filled only when ADM is 1; any other value closes the form as it loads.
         If ADM = 1 Then
             LoadPayTo()
@@ -399,26 +399,26 @@ Public Class FrmMTVMotivatorPayment
         Dim RightShift6 As Integer = (850 - X6) / 2
         Dim RightShift7 As Integer = (850 - X7) / 2
 
-        If InvSubTitle1 <> "" Then g.DrawString(InvSubTitle1, hfnt, BlueBrush, RightShift1, 16)
+        If InvSubTitle1 <> "" Then g.DrawString(InvSubTitle1, hfnt, TitleBrush, RightShift1, 16)
         If InvTitle <> "" Then
             CurrentY = CurrentY + 47
-            g.DrawString(InvTitle, InvTitleFont, BlueBrush, RightShift4, 47)
+            g.DrawString(InvTitle, InvTitleFont, TitleBrush, RightShift4, 47)
         End If
         If INVSUBTITLE4 <> "" Then
             CurrentY = CurrentY
-            g.DrawString(INVSUBTITLE4, hfnt, BlueBrush, RightShift5, CurrentY)
+            g.DrawString(INVSUBTITLE4, hfnt, TitleBrush, RightShift5, CurrentY)
         End If
         If INVSUBTITLE5 <> "" Then
             CurrentY = CurrentY + invfontheight
-            g.DrawString(INVSUBTITLE5, hfnt, BlueBrush, RightShift6, CurrentY)
+            g.DrawString(INVSUBTITLE5, hfnt, TitleBrush, RightShift6, CurrentY)
         End If
         If InvSubTitle2 <> "" Then
             CurrentY = CurrentY + invfontheight
-            g.DrawString(InvSubTitle2, hfnt, BlueBrush, RightShift2, CurrentY)
+            g.DrawString(InvSubTitle2, hfnt, TitleBrush, RightShift2, CurrentY)
         End If
         If InvSubTitle3 <> "" Then
             CurrentY = CurrentY + invfontheight
-            g.DrawString(InvSubTitle3, hfnt, BlueBrush, RightShift3, CurrentY)
+            g.DrawString(InvSubTitle3, hfnt, TitleBrush, RightShift3, CurrentY)
         End If
         CurrentY = CurrentY + invfontheight + 8
 
@@ -699,7 +699,7 @@ Public Class FrmMTVMotivatorPayment
         LoadMrMotive()
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnCancle.Click
+    Private Sub BtnCancle_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnCancle.Click
         Dim result As DialogResult = MessageBox.Show("Do You Want To Cancle This Voucher !!", "CONFIRMATION", MessageBoxButtons.OKCancel, MessageBoxIcon.Exclamation)
         If result = DialogResult.OK Then
             Dim Str, Str1, Str2 As String

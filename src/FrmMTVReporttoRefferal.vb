@@ -78,7 +78,7 @@ Public Class FrmMTVReporttoRefferal
         End If
     End Sub
 
-    Private Sub FrmAcReporttoRefferal_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub FrmMTVReporttoRefferal_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         ' Only ADM = 1 may use this screen; any other value closes the form while it is still
         ' loading.

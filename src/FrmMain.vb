@@ -116,19 +116,19 @@ Public Class FrmMain
         FrmPatientTest.Show()
     End Sub
 
-    Private Sub Label31_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LblPathocounter1.Click, LblPathocounter2.Click
+    Private Sub LblPathocounter_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LblPathocounter1.Click, LblPathocounter2.Click
         FrmPathTestCount.ShowDialog()
     End Sub
 
-    Private Sub Button10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnPathoCounter.Click
+    Private Sub BtnPathoCounter_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnPathoCounter.Click
         FrmPathTestCount.ShowDialog()
     End Sub
 
-    Private Sub Label11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Lbllist2.Click, LblList1.Click
+    Private Sub LblList_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Lbllist2.Click, LblList1.Click
         FRmPathologyReportREcord.ShowDialog()
     End Sub
 
-    Private Sub BtnOPDLab_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnListofReport.Click
+    Private Sub BtnListofReport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnListofReport.Click
         FRmPathologyReportREcord.ShowDialog()
     End Sub
 
@@ -140,14 +140,11 @@ Public Class FrmMain
         FrmTestReport.Show()
     End Sub
 
-    Private Sub Label6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Lblchemical1.Click, LblChemical2.Click, BtnChemical.Click
+    Private Sub LblChemical_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Lblchemical1.Click, LblChemical2.Click, BtnChemical.Click
         FrmCultureChamical.ShowDialog()
     End Sub
 
-    ''' <summary>
-    ''' The name refers to Label5, but this handler serves the New Test tile and its labels.
-    ''' </summary>
-    Private Sub Label5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnNewTest.Click, LblNewTest2.Click, LblNewTest1.Click
+    Private Sub BtnNewTest_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnNewTest.Click, LblNewTest2.Click, LblNewTest1.Click
         FrmTestName.ShowDialog()
     End Sub
 

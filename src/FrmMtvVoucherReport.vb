@@ -85,7 +85,7 @@ Public Class FrmMtvVoucherReport
         End If
     End Sub
 
-    Private Sub FrmACVoucherReport_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub FrmMtvVoucherReport_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' The form only opens for ADM = 1.
         If ADM = 1 Then
             DtDtae.Value = Now

@@ -25,13 +25,13 @@ Public Class FrmSettingsPrinter
         If TxtInches.Text = "" OrElse Not IsNumeric(TxtInches.Text) Then
             Exit Sub
         End If
-        Dim nHour As Double = 0
-        nHour = CDbl(TxtInches.Text)
-        Dim nNo As Integer = 0
+        Dim nInches As Double = 0
+        nInches = CDbl(TxtInches.Text)
+        Dim nPixels As Integer = 0
         ' Uses 96 pixels per inch, the same factor Load divides by; for example, 1.5 inches gives
         ' 144 pixels.
-        nNo = nHour * 96
-        TxtPixel.Text = nNo
+        nPixels = nInches * 96
+        TxtPixel.Text = nPixels
     End Sub
 
     Private Sub FrmSettingsPrinter_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
