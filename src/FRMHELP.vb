@@ -18,89 +18,89 @@ Public Class FRMHELP
         ' last branch instead. The parent "Login" node and its child "Login" node share the same
         ' text, so both always show the same page.
         If e.Node.Text.Equals("Login") Then
-            ta()
+            LoginTopic()
         ElseIf e.Node.Text.Equals("User Creation") Then
-            tb()
+            UserCreationTopic()
         ElseIf e.Node.Text.Equals("Change Password") Then
-            tc()
+            ChangePasswordTopic()
         ElseIf e.Node.Text.Equals("Main Windows") Then
-            td()
+            MainWindowsTopic()
         ElseIf e.Node.Text.Equals("Shortcuts") Then
-            te()
+            ShortcutsTopic()
         ElseIf e.Node.Text.Equals("Interface") Then
-            tf()
+            InterfaceTopic()
         ElseIf e.Node.Text.Equals("Masters") Then
-            tg()
+            MastersTopic()
         ElseIf e.Node.Text.Equals("Test Master") Then
-            th()
+            TestMasterTopic()
         ElseIf e.Node.Text.Equals("Field Master") Then
-            ti()
+            FieldMasterTopic()
         ElseIf e.Node.Text.Equals("Test Entry") Then
-            tj()
+            TestEntryTopic()
         ElseIf e.Node.Text.Equals("Test Report") Then
-            tk()
+            TestReportTopic()
         ElseIf e.Node.Text.Equals("Main Entry") Then
-            tl()
+            MainEntryTopic()
         ElseIf e.Node.Text.Equals("Linked Entry") Then
-            tm()
+            LinkedEntryTopic()
         ElseIf e.Node.Text.Equals("Records") Then
-            tn()
+            RecordsTopic()
         ElseIf e.Node.Text.Equals("Record of Reports") Then
-            toa()
+            RecordOfReportsTopic()
         ElseIf e.Node.Text.Equals("Test Counter") Then
-            tp()
+            TestCounterTopic()
         ElseIf e.Node.Text.Equals("Tests") Then
-            tq()
+            TestsTopic()
         ElseIf e.Node.Text.Equals("Examinations") Then
-            tr()
+            ExaminationsTopic()
         ElseIf e.Node.Text.Equals("Asiatic Fluid") Then
-            ts()
+            AsciticFluidTopic()
         ElseIf e.Node.Text.Equals("Plural Fluid") Then
-            tt()
+            PleuralFluidTopic()
         ElseIf e.Node.Text.Equals("Cerebro Spinal Fluid") Then
-            tu()
+            CerebroSpinalFluidTopic()
         ElseIf e.Node.Text.Equals("Seminal Fluid") Then
-            tv()
+            SeminalFluidTopic()
         ElseIf e.Node.Text.Equals("Urine") Then
-            tw()
+            UrineTopic()
         ElseIf e.Node.Text.Equals("Stool") Then
-            tx()
+            StoolTopic()
         ElseIf e.Node.Text.Equals("Bone Marrow") Then
-            ty()
+            BoneMarrowTopic()
         ElseIf e.Node.Text.Equals("Cultures") Then
-            tz()
+            CulturesTopic()
         ElseIf e.Node.Text.Equals("Entry") Then
-            t1()
+            EntryTopic()
         ElseIf e.Node.Text.Equals("Changing Chemical") Then
-            t2()
+            ChangingChemicalTopic()
         ElseIf e.Node.Text.Equals("Blood Grouping") Then
-            t3()
+            BloodGroupingTopic()
         ElseIf e.Node.Text.Equals("Bilirubin") Then
-            t4()
+            BilirubinTopic()
         ElseIf e.Node.Text.Equals("Complete Blood Count (CBC)") Then
-            t5()
+            CompleteBloodCountTopic()
         ElseIf e.Node.Text.Equals("ESR") Then
-            t6()
+            EsrTopic()
         ElseIf e.Node.Text.Equals("Lever Function Test (LFT)") Then
-            t7()
+            LiverFunctionTestTopic()
         ElseIf e.Node.Text.Equals("Lipid Profile") Then
-            t8()
+            LipidProfileTopic()
         ElseIf e.Node.Text.Equals("Prothombine Time") Then
-            t9()
+            ProthrombinTimeTopic()
         ElseIf e.Node.Text.Equals("T3,T4,TSH") Then
-            t10()
+            T3T4TshTopic()
         ElseIf e.Node.Text.Equals("Total Protein Count") Then
-            t11()
+            TotalProteinCountTopic()
         ElseIf e.Node.Text.Equals("Widal") Then
-            t12()
+            WidalTopic()
         ElseIf e.Node.Text.Equals("Defferential Blood Count (DLC)") Then
-            t13()
+            DifferentialCountTopic()
         ElseIf e.Node.Text.Equals("Chooshing Fields") Then
-            t14()
+            ChoosingFieldsTopic()
         Else
             ' Reached by any node whose text is not listed above. A new tree node therefore shows
-            ' the text from t15 until a branch is added for it in both handlers.
-            t15()
+            ' the text from OtherTopic until a branch is added for it in both handlers.
+            OtherTopic()
         End If
     End Sub
 
@@ -115,87 +115,87 @@ Public Class FRMHELP
         ' selection.
         rtb1.ReadOnly = True
         If e.Node.Text.Equals("Login") Then
-            ta()
+            LoginTopic()
         ElseIf e.Node.Text.Equals("User Creation") Then
-            tb()
+            UserCreationTopic()
         ElseIf e.Node.Text.Equals("Change Password") Then
-            tc()
+            ChangePasswordTopic()
         ElseIf e.Node.Text.Equals("Main Windows") Then
-            td()
+            MainWindowsTopic()
         ElseIf e.Node.Text.Equals("Shortcuts") Then
-            te()
+            ShortcutsTopic()
         ElseIf e.Node.Text.Equals("Interface") Then
-            tf()
+            InterfaceTopic()
         ElseIf e.Node.Text.Equals("Masters") Then
-            tg()
+            MastersTopic()
         ElseIf e.Node.Text.Equals("Test Master") Then
-            th()
+            TestMasterTopic()
         ElseIf e.Node.Text.Equals("Field Master") Then
-            ti()
+            FieldMasterTopic()
         ElseIf e.Node.Text.Equals("Test Entry") Then
-            tj()
+            TestEntryTopic()
         ElseIf e.Node.Text.Equals("Test Report") Then
-            tk()
+            TestReportTopic()
         ElseIf e.Node.Text.Equals("Main Entry") Then
-            tl()
+            MainEntryTopic()
         ElseIf e.Node.Text.Equals("Linked Entry") Then
-            tm()
+            LinkedEntryTopic()
         ElseIf e.Node.Text.Equals("Records") Then
-            tn()
+            RecordsTopic()
         ElseIf e.Node.Text.Equals("Record of Reports") Then
-            toa()
+            RecordOfReportsTopic()
         ElseIf e.Node.Text.Equals("Test Counter") Then
-            tp()
+            TestCounterTopic()
         ElseIf e.Node.Text.Equals("Tests") Then
-            tq()
+            TestsTopic()
         ElseIf e.Node.Text.Equals("Examinations") Then
-            tr()
+            ExaminationsTopic()
         ElseIf e.Node.Text.Equals("Asiatic Fluid") Then
-            ts()
+            AsciticFluidTopic()
         ElseIf e.Node.Text.Equals("Plural Fluid") Then
-            tt()
+            PleuralFluidTopic()
         ElseIf e.Node.Text.Equals("Cerebro Spinal Fluid") Then
-            tu()
+            CerebroSpinalFluidTopic()
         ElseIf e.Node.Text.Equals("Seminal Fluid") Then
-            tv()
+            SeminalFluidTopic()
         ElseIf e.Node.Text.Equals("Urine") Then
-            tw()
+            UrineTopic()
         ElseIf e.Node.Text.Equals("Stool") Then
-            tx()
+            StoolTopic()
         ElseIf e.Node.Text.Equals("Bone Marrow") Then
-            ty()
+            BoneMarrowTopic()
         ElseIf e.Node.Text.Equals("Cultures") Then
-            tz()
+            CulturesTopic()
         ElseIf e.Node.Text.Equals("Entry") Then
-            t1()
+            EntryTopic()
         ElseIf e.Node.Text.Equals("Changing Chemical") Then
-            t2()
+            ChangingChemicalTopic()
         ElseIf e.Node.Text.Equals("Blood Grouping") Then
-            t3()
+            BloodGroupingTopic()
         ElseIf e.Node.Text.Equals("Bilirubin") Then
-            t4()
+            BilirubinTopic()
         ElseIf e.Node.Text.Equals("Complete Blood Count (CBC)") Then
-            t5()
+            CompleteBloodCountTopic()
         ElseIf e.Node.Text.Equals("ESR") Then
-            t6()
+            EsrTopic()
         ElseIf e.Node.Text.Equals("Lever Function Test (LFT)") Then
-            t7()
+            LiverFunctionTestTopic()
         ElseIf e.Node.Text.Equals("Lipid Profile") Then
-            t8()
+            LipidProfileTopic()
         ElseIf e.Node.Text.Equals("Prothombine Time") Then
-            t9()
+            ProthrombinTimeTopic()
         ElseIf e.Node.Text.Equals("T3,T4,TSH") Then
-            t10()
+            T3T4TshTopic()
         ElseIf e.Node.Text.Equals("Total Protein Count") Then
-            t11()
+            TotalProteinCountTopic()
         ElseIf e.Node.Text.Equals("Widal") Then
-            t12()
+            WidalTopic()
         ElseIf e.Node.Text.Equals("Defferential Blood Count (DLC)") Then
-            t13()
+            DifferentialCountTopic()
         ElseIf e.Node.Text.Equals("Chooshing Fields") Then
-            t14()
+            ChoosingFieldsTopic()
         Else
-            t15()
+            OtherTopic()
         End If
     End Sub
 
@@ -207,354 +207,354 @@ Public Class FRMHELP
     ''' <summary>
     ''' Page for the "Login" topic, used by both nodes of that name.
     ''' </summary>
-    Sub ta()
+    Sub LoginTopic()
         ' Clear comes first in every helper, so selecting topics one after another replaces the
         ' panel's text rather than adding to it.
         rtb1.Clear()
-        ' Each paragraph ends with Chr(13) + Chr(10), a carriage return and line feed. The lone CR
+        ' Each paragraph ends with vbCrLf, a carriage return and line feed. The lone CR
         ' LF on the next line adds the empty line between paragraphs.
-        rtb1.AppendText("The Software will only open on valid login with Login ID and Password Created by Administrator." + Chr(13) + Chr(10))
-        rtb1.AppendText(Chr(13) + Chr(10))
-        rtb1.AppendText("After Loging in Successfully you will be redirected to the main interface of the software." + Chr(13) + Chr(10))
-        rtb1.AppendText(Chr(13) + Chr(10))
-        rtb1.AppendText("This login also decides your permissions (basic version does not have this feature) like acoounts, registration, reporting, administration etc." + Chr(13) + Chr(10))
-        rtb1.AppendText(Chr(13) + Chr(10))
-        rtb1.AppendText("Don't Disclose your ID and Password to any one the responcibility of entries by your Login ID will be yours." + Chr(13) + Chr(10))
+        rtb1.AppendText("The Software will only open on valid login with Login ID and Password Created by Administrator." + vbCrLf)
+        rtb1.AppendText(vbCrLf)
+        rtb1.AppendText("After Loging in Successfully you will be redirected to the main interface of the software." + vbCrLf)
+        rtb1.AppendText(vbCrLf)
+        rtb1.AppendText("This login also decides your permissions (basic version does not have this feature) like acoounts, registration, reporting, administration etc." + vbCrLf)
+        rtb1.AppendText(vbCrLf)
+        rtb1.AppendText("Don't Disclose your ID and Password to any one the responcibility of entries by your Login ID will be yours." + vbCrLf)
     End Sub
     ''' <summary>
     ''' Page for "User Creation".
     ''' </summary>
-    Sub tb()
+    Sub UserCreationTopic()
         rtb1.Clear()
-        rtb1.AppendText("To Create new user Select the type of permissions you want to assign to a user (in Basic Version of Software only one type of user is defined) type their name and other details required." + Chr(13) + Chr(10))
-        rtb1.AppendText(Chr(13) + Chr(10))
-        rtb1.AppendText("Try to keep the Login id as it will resemble your name to find the entries done by you will be distingused easyly." + Chr(13) + Chr(10))
-        rtb1.AppendText(Chr(13) + Chr(10))
-        rtb1.AppendText("create an user very carefuly" + Chr(13) + Chr(10))
+        rtb1.AppendText("To Create new user Select the type of permissions you want to assign to a user (in Basic Version of Software only one type of user is defined) type their name and other details required." + vbCrLf)
+        rtb1.AppendText(vbCrLf)
+        rtb1.AppendText("Try to keep the Login id as it will resemble your name to find the entries done by you will be distingused easyly." + vbCrLf)
+        rtb1.AppendText(vbCrLf)
+        rtb1.AppendText("create an user very carefuly" + vbCrLf)
     End Sub
     ''' <summary>
     ''' Page for "Change Password".
     ''' </summary>
-    Sub tc()
+    Sub ChangePasswordTopic()
         rtb1.Clear()
-        rtb1.AppendText("Administrator does not need to know the old password of a user to change the password. but users may only be able to change their own password.." + Chr(13) + Chr(10))
-        rtb1.AppendText(Chr(13) + Chr(10))
-        rtb1.AppendText("You should change your password regularly to avoide any missuse of your user ID." + Chr(13) + Chr(10))
+        rtb1.AppendText("Administrator does not need to know the old password of a user to change the password. but users may only be able to change their own password.." + vbCrLf)
+        rtb1.AppendText(vbCrLf)
+        rtb1.AppendText("You should change your password regularly to avoide any missuse of your user ID." + vbCrLf)
     End Sub
     ''' <summary>
     ''' Page for "Main Windows". It repeats the icon description and the shortcut list, so a change
-    ''' to either must also be made in te and tf, which carry their own copies.
+    ''' to either must also be made in ShortcutsTopic and InterfaceTopic, which carry their own copies.
     ''' </summary>
-    Sub td()
+    Sub MainWindowsTopic()
         rtb1.Clear()
-        rtb1.AppendText("The Main Interface Windows." + Chr(13) + Chr(10))
-        rtb1.AppendText(Chr(13) + Chr(10))
-        rtb1.AppendText("After Loging Successfully you will be redirected to the main interface of the software." + Chr(13) + Chr(10))
-        rtb1.AppendText(Chr(13) + Chr(10))
-        rtb1.AppendText("The Right hand side of the main interface window (miw) there are icons for Lab Entry, Lab Report, Lab Record, Test Count, Culture Chemical and New Test. To open any of these window you just need to Click on the icon. the new windows will open for every purpose." + Chr(13) + Chr(10))
-        rtb1.AppendText(Chr(13) + Chr(10))
-        rtb1.AppendText("The Menu Of the main windows is at the top of window which contains many links to other windows which can be accessed by Shortcuts. Below is the list of Short Cuts" + Chr(13) + Chr(10))
-        rtb1.AppendText(Chr(13) + Chr(10))
+        rtb1.AppendText("The Main Interface Windows." + vbCrLf)
+        rtb1.AppendText(vbCrLf)
+        rtb1.AppendText("After Loging Successfully you will be redirected to the main interface of the software." + vbCrLf)
+        rtb1.AppendText(vbCrLf)
+        rtb1.AppendText("The Right hand side of the main interface window (miw) there are icons for Lab Entry, Lab Report, Lab Record, Test Count, Culture Chemical and New Test. To open any of these window you just need to Click on the icon. the new windows will open for every purpose." + vbCrLf)
+        rtb1.AppendText(vbCrLf)
+        rtb1.AppendText("The Menu Of the main windows is at the top of window which contains many links to other windows which can be accessed by Shortcuts. Below is the list of Short Cuts" + vbCrLf)
+        rtb1.AppendText(vbCrLf)
         ' The spaces after each key name line the labels up into a column only when the panel uses
         ' the 10 pt Microsoft Sans Serif set in the designer. A different font or size shifts the
         ' columns.
-        rtb1.AppendText("Alt + P                Pathology (menu" + Chr(13) + Chr(10))
-        rtb1.AppendText("         F2              Patient Test" + Chr(13) + Chr(10))
-        rtb1.AppendText("         F3              Lab Report" + Chr(13) + Chr(10))
-        rtb1.AppendText("         F4              Create Test" + Chr(13) + Chr(10))
-        rtb1.AppendText("         F5              Culture Chemical" + Chr(13) + Chr(10))
-        rtb1.AppendText("         F6              Pathological Reports" + Chr(13) + Chr(10))
-        rtb1.AppendText("         F7              Patho Counter" + Chr(13) + Chr(10))
-        rtb1.AppendText("         F8              Create New Culture" + Chr(13) + Chr(10))
-        rtb1.AppendText(Chr(13) + Chr(10))
-        rtb1.AppendText("Alt + R                Reports (menu)" + Chr(13) + Chr(10))
+        rtb1.AppendText("Alt + P                Pathology (menu" + vbCrLf)
+        rtb1.AppendText("         F2              Patient Test" + vbCrLf)
+        rtb1.AppendText("         F3              Lab Report" + vbCrLf)
+        rtb1.AppendText("         F4              Create Test" + vbCrLf)
+        rtb1.AppendText("         F5              Culture Chemical" + vbCrLf)
+        rtb1.AppendText("         F6              Pathological Reports" + vbCrLf)
+        rtb1.AppendText("         F7              Patho Counter" + vbCrLf)
+        rtb1.AppendText("         F8              Create New Culture" + vbCrLf)
+        rtb1.AppendText(vbCrLf)
+        rtb1.AppendText("Alt + R                Reports (menu)" + vbCrLf)
         ' RichTextBox shows "&" as a plain character and does not treat it as an access-key
         ' marker, so the label appears with the ampersand.
-        rtb1.AppendText("         F8              Pathological &Bill Report" + Chr(13) + Chr(10))
-        rtb1.AppendText("         F7              Patho Counter" + Chr(13) + Chr(10))
-        rtb1.AppendText(Chr(13) + Chr(10))
-        rtb1.AppendText("Alt + U                User (menu)" + Chr(13) + Chr(10))
-        rtb1.AppendText("         F9              Create User" + Chr(13) + Chr(10))
-        rtb1.AppendText("         F10            Change Password" + Chr(13) + Chr(10))
-        rtb1.AppendText(Chr(13) + Chr(10))
-        rtb1.AppendText("Alt + H                Help (menu)" + Chr(13) + Chr(10))
-        rtb1.AppendText("         F1              About PrineLia" + Chr(13) + Chr(10))
+        rtb1.AppendText("         F8              Pathological &Bill Report" + vbCrLf)
+        rtb1.AppendText("         F7              Patho Counter" + vbCrLf)
+        rtb1.AppendText(vbCrLf)
+        rtb1.AppendText("Alt + U                User (menu)" + vbCrLf)
+        rtb1.AppendText("         F9              Create User" + vbCrLf)
+        rtb1.AppendText("         F10            Change Password" + vbCrLf)
+        rtb1.AppendText(vbCrLf)
+        rtb1.AppendText("Alt + H                Help (menu)" + vbCrLf)
+        rtb1.AppendText("         F1              About PrineLia" + vbCrLf)
         ' The last line also ends in CR LF, which leaves an empty line after the text.
-        rtb1.AppendText("Ctrl + M              Contact Cybezo" + Chr(13) + Chr(10))
+        rtb1.AppendText("Ctrl + M              Contact Cybezo" + vbCrLf)
     End Sub
     ''' <summary>
     ''' Page for "Shortcuts": only the shortcut list, without the interface paragraphs.
     ''' </summary>
-    Sub te()
+    Sub ShortcutsTopic()
         rtb1.Clear()
-        rtb1.AppendText("Alt + P                Pathology (menu" + Chr(13) + Chr(10))
-        rtb1.AppendText("         F2              Patient Test" + Chr(13) + Chr(10))
-        rtb1.AppendText("         F3              Lab Report" + Chr(13) + Chr(10))
-        rtb1.AppendText("         F4              Create Test" + Chr(13) + Chr(10))
-        rtb1.AppendText("         F5              Culture Chemical" + Chr(13) + Chr(10))
-        rtb1.AppendText("         F6              Pathological Reports" + Chr(13) + Chr(10))
-        rtb1.AppendText("         F7              Patho Counter" + Chr(13) + Chr(10))
-        rtb1.AppendText(Chr(13) + Chr(10))
-        rtb1.AppendText("Alt + R                Reports (menu)" + Chr(13) + Chr(10))
-        rtb1.AppendText("         F8              Pathological &Bill Report" + Chr(13) + Chr(10))
-        rtb1.AppendText("         F7              Patho Counter" + Chr(13) + Chr(10))
-        rtb1.AppendText(Chr(13) + Chr(10))
-        rtb1.AppendText("Alt + U                User (menu)" + Chr(13) + Chr(10))
-        rtb1.AppendText("         F9              Create User" + Chr(13) + Chr(10))
-        rtb1.AppendText("         F10            Change Password" + Chr(13) + Chr(10))
-        rtb1.AppendText(Chr(13) + Chr(10))
-        rtb1.AppendText("Alt + H                Help (menu)" + Chr(13) + Chr(10))
-        rtb1.AppendText("         F1              About PrineLia" + Chr(13) + Chr(10))
-        rtb1.AppendText("Ctrl + M              Contact Cybezo" + Chr(13) + Chr(10))
+        rtb1.AppendText("Alt + P                Pathology (menu" + vbCrLf)
+        rtb1.AppendText("         F2              Patient Test" + vbCrLf)
+        rtb1.AppendText("         F3              Lab Report" + vbCrLf)
+        rtb1.AppendText("         F4              Create Test" + vbCrLf)
+        rtb1.AppendText("         F5              Culture Chemical" + vbCrLf)
+        rtb1.AppendText("         F6              Pathological Reports" + vbCrLf)
+        rtb1.AppendText("         F7              Patho Counter" + vbCrLf)
+        rtb1.AppendText(vbCrLf)
+        rtb1.AppendText("Alt + R                Reports (menu)" + vbCrLf)
+        rtb1.AppendText("         F8              Pathological &Bill Report" + vbCrLf)
+        rtb1.AppendText("         F7              Patho Counter" + vbCrLf)
+        rtb1.AppendText(vbCrLf)
+        rtb1.AppendText("Alt + U                User (menu)" + vbCrLf)
+        rtb1.AppendText("         F9              Create User" + vbCrLf)
+        rtb1.AppendText("         F10            Change Password" + vbCrLf)
+        rtb1.AppendText(vbCrLf)
+        rtb1.AppendText("Alt + H                Help (menu)" + vbCrLf)
+        rtb1.AppendText("         F1              About PrineLia" + vbCrLf)
+        rtb1.AppendText("Ctrl + M              Contact Cybezo" + vbCrLf)
     End Sub
     ''' <summary>
     ''' Page for "Interface": the icon and menu paragraphs followed by the same shortcut list.
     ''' </summary>
-    Sub tf()
+    Sub InterfaceTopic()
         rtb1.Clear()
-        rtb1.AppendText("The Right hand side of the main interface window (miw) there are icons for Lab Entry, Lab Report, Lab Record, Test Count, Culture Chemical and New Test. To open any of these window you just need to Click on the icon. the new windows will open for every purpose." + Chr(13) + Chr(10))
-        rtb1.AppendText(Chr(13) + Chr(10))
-        rtb1.AppendText("The Menu Of the main windows is at the top of window which contains many links to other windows which can be accessed by Shortcuts. Below is the list of Short Cuts" + Chr(13) + Chr(10))
-        rtb1.AppendText(Chr(13) + Chr(10))
-        rtb1.AppendText("Alt + P                Pathology (menu" + Chr(13) + Chr(10))
-        rtb1.AppendText("         F2              Patient Test" + Chr(13) + Chr(10))
-        rtb1.AppendText("         F3              Lab Report" + Chr(13) + Chr(10))
-        rtb1.AppendText("         F4              Create Test" + Chr(13) + Chr(10))
-        rtb1.AppendText("         F5              Culture Chemical" + Chr(13) + Chr(10))
-        rtb1.AppendText("         F6              Pathological Reports" + Chr(13) + Chr(10))
-        rtb1.AppendText("         F7              Patho Counter" + Chr(13) + Chr(10))
-        rtb1.AppendText(Chr(13) + Chr(10))
-        rtb1.AppendText("Alt + R                Reports (menu)" + Chr(13) + Chr(10))
-        rtb1.AppendText("         F8              Pathological &Bill Report" + Chr(13) + Chr(10))
-        rtb1.AppendText("         F7              Patho Counter" + Chr(13) + Chr(10))
-        rtb1.AppendText(Chr(13) + Chr(10))
-        rtb1.AppendText("Alt + U                User (menu)" + Chr(13) + Chr(10))
-        rtb1.AppendText("         F9              Create User" + Chr(13) + Chr(10))
-        rtb1.AppendText("         F10            Change Password" + Chr(13) + Chr(10))
-        rtb1.AppendText(Chr(13) + Chr(10))
-        rtb1.AppendText("Alt + H                Help (menu)" + Chr(13) + Chr(10))
-        rtb1.AppendText("         F1              About PrineLia" + Chr(13) + Chr(10))
-        rtb1.AppendText("Ctrl + M              Contact Cybezo" + Chr(13) + Chr(10))
+        rtb1.AppendText("The Right hand side of the main interface window (miw) there are icons for Lab Entry, Lab Report, Lab Record, Test Count, Culture Chemical and New Test. To open any of these window you just need to Click on the icon. the new windows will open for every purpose." + vbCrLf)
+        rtb1.AppendText(vbCrLf)
+        rtb1.AppendText("The Menu Of the main windows is at the top of window which contains many links to other windows which can be accessed by Shortcuts. Below is the list of Short Cuts" + vbCrLf)
+        rtb1.AppendText(vbCrLf)
+        rtb1.AppendText("Alt + P                Pathology (menu" + vbCrLf)
+        rtb1.AppendText("         F2              Patient Test" + vbCrLf)
+        rtb1.AppendText("         F3              Lab Report" + vbCrLf)
+        rtb1.AppendText("         F4              Create Test" + vbCrLf)
+        rtb1.AppendText("         F5              Culture Chemical" + vbCrLf)
+        rtb1.AppendText("         F6              Pathological Reports" + vbCrLf)
+        rtb1.AppendText("         F7              Patho Counter" + vbCrLf)
+        rtb1.AppendText(vbCrLf)
+        rtb1.AppendText("Alt + R                Reports (menu)" + vbCrLf)
+        rtb1.AppendText("         F8              Pathological &Bill Report" + vbCrLf)
+        rtb1.AppendText("         F7              Patho Counter" + vbCrLf)
+        rtb1.AppendText(vbCrLf)
+        rtb1.AppendText("Alt + U                User (menu)" + vbCrLf)
+        rtb1.AppendText("         F9              Create User" + vbCrLf)
+        rtb1.AppendText("         F10            Change Password" + vbCrLf)
+        rtb1.AppendText(vbCrLf)
+        rtb1.AppendText("Alt + H                Help (menu)" + vbCrLf)
+        rtb1.AppendText("         F1              About PrineLia" + vbCrLf)
+        rtb1.AppendText("Ctrl + M              Contact Cybezo" + vbCrLf)
     End Sub
     ''' <summary>
-    ''' Every helper from here to t15 writes the same two paragraphs. A topic gets its own text only
+    ''' Every helper from here to OtherTopic writes the same two paragraphs. A topic gets its own text only
     ''' by changing the helper that its branch calls.
     ''' </summary>
-    Sub tg()
+    Sub MastersTopic()
         rtb1.Clear()
-        rtb1.AppendText("The Software will only open on valid login with Login ID and Password Created by Administrator." + Chr(13) + Chr(10))
-        rtb1.AppendText(Chr(13) + Chr(10))
-        rtb1.AppendText("After Loging Successfully you will be redirected to the main interface of the software." + Chr(13) + Chr(10))
+        rtb1.AppendText("The Software will only open on valid login with Login ID and Password Created by Administrator." + vbCrLf)
+        rtb1.AppendText(vbCrLf)
+        rtb1.AppendText("After Loging Successfully you will be redirected to the main interface of the software." + vbCrLf)
     End Sub
-    Sub th()
+    Sub TestMasterTopic()
         rtb1.Clear()
-        rtb1.AppendText("The Software will only open on valid login with Login ID and Password Created by Administrator." + Chr(13) + Chr(10))
-        rtb1.AppendText(Chr(13) + Chr(10))
-        rtb1.AppendText("After Loging Successfully you will be redirected to the main interface of the software." + Chr(13) + Chr(10))
+        rtb1.AppendText("The Software will only open on valid login with Login ID and Password Created by Administrator." + vbCrLf)
+        rtb1.AppendText(vbCrLf)
+        rtb1.AppendText("After Loging Successfully you will be redirected to the main interface of the software." + vbCrLf)
     End Sub
-    Sub ti()
+    Sub FieldMasterTopic()
         rtb1.Clear()
-        rtb1.AppendText("The Software will only open on valid login with Login ID and Password Created by Administrator." + Chr(13) + Chr(10))
-        rtb1.AppendText(Chr(13) + Chr(10))
-        rtb1.AppendText("After Loging Successfully you will be redirected to the main interface of the software." + Chr(13) + Chr(10))
+        rtb1.AppendText("The Software will only open on valid login with Login ID and Password Created by Administrator." + vbCrLf)
+        rtb1.AppendText(vbCrLf)
+        rtb1.AppendText("After Loging Successfully you will be redirected to the main interface of the software." + vbCrLf)
     End Sub
-    Sub tj()
+    Sub TestEntryTopic()
         rtb1.Clear()
-        rtb1.AppendText("The Software will only open on valid login with Login ID and Password Created by Administrator." + Chr(13) + Chr(10))
-        rtb1.AppendText(Chr(13) + Chr(10))
-        rtb1.AppendText("After Loging Successfully you will be redirected to the main interface of the software." + Chr(13) + Chr(10))
+        rtb1.AppendText("The Software will only open on valid login with Login ID and Password Created by Administrator." + vbCrLf)
+        rtb1.AppendText(vbCrLf)
+        rtb1.AppendText("After Loging Successfully you will be redirected to the main interface of the software." + vbCrLf)
     End Sub
-    Sub tk()
+    Sub TestReportTopic()
         rtb1.Clear()
-        rtb1.AppendText("The Software will only open on valid login with Login ID and Password Created by Administrator." + Chr(13) + Chr(10))
-        rtb1.AppendText(Chr(13) + Chr(10))
-        rtb1.AppendText("After Loging Successfully you will be redirected to the main interface of the software." + Chr(13) + Chr(10))
+        rtb1.AppendText("The Software will only open on valid login with Login ID and Password Created by Administrator." + vbCrLf)
+        rtb1.AppendText(vbCrLf)
+        rtb1.AppendText("After Loging Successfully you will be redirected to the main interface of the software." + vbCrLf)
     End Sub
-    Sub tl()
+    Sub MainEntryTopic()
         rtb1.Clear()
-        rtb1.AppendText("The Software will only open on valid login with Login ID and Password Created by Administrator." + Chr(13) + Chr(10))
-        rtb1.AppendText(Chr(13) + Chr(10))
-        rtb1.AppendText("After Loging Successfully you will be redirected to the main interface of the software." + Chr(13) + Chr(10))
+        rtb1.AppendText("The Software will only open on valid login with Login ID and Password Created by Administrator." + vbCrLf)
+        rtb1.AppendText(vbCrLf)
+        rtb1.AppendText("After Loging Successfully you will be redirected to the main interface of the software." + vbCrLf)
     End Sub
-    Sub tm()
+    Sub LinkedEntryTopic()
         rtb1.Clear()
-        rtb1.AppendText("The Software will only open on valid login with Login ID and Password Created by Administrator." + Chr(13) + Chr(10))
-        rtb1.AppendText(Chr(13) + Chr(10))
-        rtb1.AppendText("After Loging Successfully you will be redirected to the main interface of the software." + Chr(13) + Chr(10))
+        rtb1.AppendText("The Software will only open on valid login with Login ID and Password Created by Administrator." + vbCrLf)
+        rtb1.AppendText(vbCrLf)
+        rtb1.AppendText("After Loging Successfully you will be redirected to the main interface of the software." + vbCrLf)
     End Sub
-    Sub tn()
+    Sub RecordsTopic()
         rtb1.Clear()
-        rtb1.AppendText("The Software will only open on valid login with Login ID and Password Created by Administrator." + Chr(13) + Chr(10))
-        rtb1.AppendText(Chr(13) + Chr(10))
-        rtb1.AppendText("After Loging Successfully you will be redirected to the main interface of the software." + Chr(13) + Chr(10))
+        rtb1.AppendText("The Software will only open on valid login with Login ID and Password Created by Administrator." + vbCrLf)
+        rtb1.AppendText(vbCrLf)
+        rtb1.AppendText("After Loging Successfully you will be redirected to the main interface of the software." + vbCrLf)
     End Sub
-    Sub toa()
+    Sub RecordOfReportsTopic()
         rtb1.Clear()
-        rtb1.AppendText("The Software will only open on valid login with Login ID and Password Created by Administrator." + Chr(13) + Chr(10))
-        rtb1.AppendText(Chr(13) + Chr(10))
-        rtb1.AppendText("After Loging Successfully you will be redirected to the main interface of the software." + Chr(13) + Chr(10))
+        rtb1.AppendText("The Software will only open on valid login with Login ID and Password Created by Administrator." + vbCrLf)
+        rtb1.AppendText(vbCrLf)
+        rtb1.AppendText("After Loging Successfully you will be redirected to the main interface of the software." + vbCrLf)
     End Sub
-    Sub tp()
+    Sub TestCounterTopic()
         rtb1.Clear()
-        rtb1.AppendText("The Software will only open on valid login with Login ID and Password Created by Administrator." + Chr(13) + Chr(10))
-        rtb1.AppendText(Chr(13) + Chr(10))
-        rtb1.AppendText("After Loging Successfully you will be redirected to the main interface of the software." + Chr(13) + Chr(10))
+        rtb1.AppendText("The Software will only open on valid login with Login ID and Password Created by Administrator." + vbCrLf)
+        rtb1.AppendText(vbCrLf)
+        rtb1.AppendText("After Loging Successfully you will be redirected to the main interface of the software." + vbCrLf)
     End Sub
     ''' <summary>
     ''' Page for "Tests".
     ''' </summary>
-    Sub tq()
+    Sub TestsTopic()
         rtb1.Clear()
-        rtb1.AppendText("The Software will only open on valid login with Login ID and Password Created by Administrator." + Chr(13) + Chr(10))
-        rtb1.AppendText(Chr(13) + Chr(10))
-        rtb1.AppendText("After Loging Successfully you will be redirected to the main interface of the software." + Chr(13) + Chr(10))
+        rtb1.AppendText("The Software will only open on valid login with Login ID and Password Created by Administrator." + vbCrLf)
+        rtb1.AppendText(vbCrLf)
+        rtb1.AppendText("After Loging Successfully you will be redirected to the main interface of the software." + vbCrLf)
     End Sub
-    Sub tr()
+    Sub ExaminationsTopic()
         rtb1.Clear()
-        rtb1.AppendText("The Software will only open on valid login with Login ID and Password Created by Administrator." + Chr(13) + Chr(10))
-        rtb1.AppendText(Chr(13) + Chr(10))
-        rtb1.AppendText("After Loging Successfully you will be redirected to the main interface of the software." + Chr(13) + Chr(10))
+        rtb1.AppendText("The Software will only open on valid login with Login ID and Password Created by Administrator." + vbCrLf)
+        rtb1.AppendText(vbCrLf)
+        rtb1.AppendText("After Loging Successfully you will be redirected to the main interface of the software." + vbCrLf)
     End Sub
-    Sub ts()
+    Sub AsciticFluidTopic()
         rtb1.Clear()
-        rtb1.AppendText("The Software will only open on valid login with Login ID and Password Created by Administrator." + Chr(13) + Chr(10))
-        rtb1.AppendText(Chr(13) + Chr(10))
-        rtb1.AppendText("After Loging Successfully you will be redirected to the main interface of the software." + Chr(13) + Chr(10))
+        rtb1.AppendText("The Software will only open on valid login with Login ID and Password Created by Administrator." + vbCrLf)
+        rtb1.AppendText(vbCrLf)
+        rtb1.AppendText("After Loging Successfully you will be redirected to the main interface of the software." + vbCrLf)
     End Sub
-    Sub tt()
+    Sub PleuralFluidTopic()
         rtb1.Clear()
-        rtb1.AppendText("The Software will only open on valid login with Login ID and Password Created by Administrator." + Chr(13) + Chr(10))
-        rtb1.AppendText(Chr(13) + Chr(10))
-        rtb1.AppendText("After Loging Successfully you will be redirected to the main interface of the software." + Chr(13) + Chr(10))
+        rtb1.AppendText("The Software will only open on valid login with Login ID and Password Created by Administrator." + vbCrLf)
+        rtb1.AppendText(vbCrLf)
+        rtb1.AppendText("After Loging Successfully you will be redirected to the main interface of the software." + vbCrLf)
     End Sub
-    Sub tu()
+    Sub CerebroSpinalFluidTopic()
         rtb1.Clear()
-        rtb1.AppendText("The Software will only open on valid login with Login ID and Password Created by Administrator." + Chr(13) + Chr(10))
-        rtb1.AppendText(Chr(13) + Chr(10))
-        rtb1.AppendText("After Loging Successfully you will be redirected to the main interface of the software." + Chr(13) + Chr(10))
+        rtb1.AppendText("The Software will only open on valid login with Login ID and Password Created by Administrator." + vbCrLf)
+        rtb1.AppendText(vbCrLf)
+        rtb1.AppendText("After Loging Successfully you will be redirected to the main interface of the software." + vbCrLf)
     End Sub
-    Sub tv()
+    Sub SeminalFluidTopic()
         rtb1.Clear()
-        rtb1.AppendText("The Software will only open on valid login with Login ID and Password Created by Administrator." + Chr(13) + Chr(10))
-        rtb1.AppendText(Chr(13) + Chr(10))
-        rtb1.AppendText("After Loging Successfully you will be redirected to the main interface of the software." + Chr(13) + Chr(10))
+        rtb1.AppendText("The Software will only open on valid login with Login ID and Password Created by Administrator." + vbCrLf)
+        rtb1.AppendText(vbCrLf)
+        rtb1.AppendText("After Loging Successfully you will be redirected to the main interface of the software." + vbCrLf)
     End Sub
-    Sub tw()
+    Sub UrineTopic()
         rtb1.Clear()
-        rtb1.AppendText("The Software will only open on valid login with Login ID and Password Created by Administrator." + Chr(13) + Chr(10))
-        rtb1.AppendText(Chr(13) + Chr(10))
-        rtb1.AppendText("After Loging Successfully you will be redirected to the main interface of the software." + Chr(13) + Chr(10))
+        rtb1.AppendText("The Software will only open on valid login with Login ID and Password Created by Administrator." + vbCrLf)
+        rtb1.AppendText(vbCrLf)
+        rtb1.AppendText("After Loging Successfully you will be redirected to the main interface of the software." + vbCrLf)
     End Sub
-    Sub tx()
+    Sub StoolTopic()
         rtb1.Clear()
-        rtb1.AppendText("The Software will only open on valid login with Login ID and Password Created by Administrator." + Chr(13) + Chr(10))
-        rtb1.AppendText(Chr(13) + Chr(10))
-        rtb1.AppendText("After Loging Successfully you will be redirected to the main interface of the software." + Chr(13) + Chr(10))
+        rtb1.AppendText("The Software will only open on valid login with Login ID and Password Created by Administrator." + vbCrLf)
+        rtb1.AppendText(vbCrLf)
+        rtb1.AppendText("After Loging Successfully you will be redirected to the main interface of the software." + vbCrLf)
     End Sub
-    Sub ty()
+    Sub BoneMarrowTopic()
         rtb1.Clear()
-        rtb1.AppendText("The Software will only open on valid login with Login ID and Password Created by Administrator." + Chr(13) + Chr(10))
-        rtb1.AppendText(Chr(13) + Chr(10))
-        rtb1.AppendText("After Loging Successfully you will be redirected to the main interface of the software." + Chr(13) + Chr(10))
+        rtb1.AppendText("The Software will only open on valid login with Login ID and Password Created by Administrator." + vbCrLf)
+        rtb1.AppendText(vbCrLf)
+        rtb1.AppendText("After Loging Successfully you will be redirected to the main interface of the software." + vbCrLf)
     End Sub
-    Sub tz()
+    Sub CulturesTopic()
         rtb1.Clear()
-        rtb1.AppendText("The Software will only open on valid login with Login ID and Password Created by Administrator." + Chr(13) + Chr(10))
-        rtb1.AppendText(Chr(13) + Chr(10))
-        rtb1.AppendText("After Loging Successfully you will be redirected to the main interface of the software." + Chr(13) + Chr(10))
+        rtb1.AppendText("The Software will only open on valid login with Login ID and Password Created by Administrator." + vbCrLf)
+        rtb1.AppendText(vbCrLf)
+        rtb1.AppendText("After Loging Successfully you will be redirected to the main interface of the software." + vbCrLf)
     End Sub
-    Sub t1()
+    Sub EntryTopic()
         rtb1.Clear()
-        rtb1.AppendText("The Software will only open on valid login with Login ID and Password Created by Administrator." + Chr(13) + Chr(10))
-        rtb1.AppendText(Chr(13) + Chr(10))
-        rtb1.AppendText("After Loging Successfully you will be redirected to the main interface of the software." + Chr(13) + Chr(10))
+        rtb1.AppendText("The Software will only open on valid login with Login ID and Password Created by Administrator." + vbCrLf)
+        rtb1.AppendText(vbCrLf)
+        rtb1.AppendText("After Loging Successfully you will be redirected to the main interface of the software." + vbCrLf)
     End Sub
-    Sub t2()
+    Sub ChangingChemicalTopic()
         rtb1.Clear()
-        rtb1.AppendText("The Software will only open on valid login with Login ID and Password Created by Administrator." + Chr(13) + Chr(10))
-        rtb1.AppendText(Chr(13) + Chr(10))
-        rtb1.AppendText("After Loging Successfully you will be redirected to the main interface of the software." + Chr(13) + Chr(10))
+        rtb1.AppendText("The Software will only open on valid login with Login ID and Password Created by Administrator." + vbCrLf)
+        rtb1.AppendText(vbCrLf)
+        rtb1.AppendText("After Loging Successfully you will be redirected to the main interface of the software." + vbCrLf)
     End Sub
-    Sub t3()
+    Sub BloodGroupingTopic()
         rtb1.Clear()
-        rtb1.AppendText("The Software will only open on valid login with Login ID and Password Created by Administrator." + Chr(13) + Chr(10))
-        rtb1.AppendText(Chr(13) + Chr(10))
-        rtb1.AppendText("After Loging Successfully you will be redirected to the main interface of the software." + Chr(13) + Chr(10))
+        rtb1.AppendText("The Software will only open on valid login with Login ID and Password Created by Administrator." + vbCrLf)
+        rtb1.AppendText(vbCrLf)
+        rtb1.AppendText("After Loging Successfully you will be redirected to the main interface of the software." + vbCrLf)
     End Sub
-    Sub t4()
+    Sub BilirubinTopic()
         rtb1.Clear()
-        rtb1.AppendText("The Software will only open on valid login with Login ID and Password Created by Administrator." + Chr(13) + Chr(10))
-        rtb1.AppendText(Chr(13) + Chr(10))
-        rtb1.AppendText("After Loging Successfully you will be redirected to the main interface of the software." + Chr(13) + Chr(10))
+        rtb1.AppendText("The Software will only open on valid login with Login ID and Password Created by Administrator." + vbCrLf)
+        rtb1.AppendText(vbCrLf)
+        rtb1.AppendText("After Loging Successfully you will be redirected to the main interface of the software." + vbCrLf)
     End Sub
-    Sub t5()
+    Sub CompleteBloodCountTopic()
         rtb1.Clear()
-        rtb1.AppendText("The Software will only open on valid login with Login ID and Password Created by Administrator." + Chr(13) + Chr(10))
-        rtb1.AppendText(Chr(13) + Chr(10))
-        rtb1.AppendText("After Loging Successfully you will be redirected to the main interface of the software." + Chr(13) + Chr(10))
+        rtb1.AppendText("The Software will only open on valid login with Login ID and Password Created by Administrator." + vbCrLf)
+        rtb1.AppendText(vbCrLf)
+        rtb1.AppendText("After Loging Successfully you will be redirected to the main interface of the software." + vbCrLf)
     End Sub
-    Sub t6()
+    Sub EsrTopic()
         rtb1.Clear()
-        rtb1.AppendText("The Software will only open on valid login with Login ID and Password Created by Administrator." + Chr(13) + Chr(10))
-        rtb1.AppendText(Chr(13) + Chr(10))
-        rtb1.AppendText("After Loging Successfully you will be redirected to the main interface of the software." + Chr(13) + Chr(10))
+        rtb1.AppendText("The Software will only open on valid login with Login ID and Password Created by Administrator." + vbCrLf)
+        rtb1.AppendText(vbCrLf)
+        rtb1.AppendText("After Loging Successfully you will be redirected to the main interface of the software." + vbCrLf)
     End Sub
-    Sub t7()
+    Sub LiverFunctionTestTopic()
         rtb1.Clear()
-        rtb1.AppendText("The Software will only open on valid login with Login ID and Password Created by Administrator." + Chr(13) + Chr(10))
-        rtb1.AppendText(Chr(13) + Chr(10))
-        rtb1.AppendText("After Loging Successfully you will be redirected to the main interface of the software." + Chr(13) + Chr(10))
+        rtb1.AppendText("The Software will only open on valid login with Login ID and Password Created by Administrator." + vbCrLf)
+        rtb1.AppendText(vbCrLf)
+        rtb1.AppendText("After Loging Successfully you will be redirected to the main interface of the software." + vbCrLf)
     End Sub
-    Sub t8()
+    Sub LipidProfileTopic()
         rtb1.Clear()
-        rtb1.AppendText("The Software will only open on valid login with Login ID and Password Created by Administrator." + Chr(13) + Chr(10))
-        rtb1.AppendText(Chr(13) + Chr(10))
-        rtb1.AppendText("After Loging Successfully you will be redirected to the main interface of the software." + Chr(13) + Chr(10))
+        rtb1.AppendText("The Software will only open on valid login with Login ID and Password Created by Administrator." + vbCrLf)
+        rtb1.AppendText(vbCrLf)
+        rtb1.AppendText("After Loging Successfully you will be redirected to the main interface of the software." + vbCrLf)
     End Sub
-    Sub t9()
+    Sub ProthrombinTimeTopic()
         rtb1.Clear()
-        rtb1.AppendText("The Software will only open on valid login with Login ID and Password Created by Administrator." + Chr(13) + Chr(10))
-        rtb1.AppendText(Chr(13) + Chr(10))
-        rtb1.AppendText("After Loging Successfully you will be redirected to the main interface of the software." + Chr(13) + Chr(10))
+        rtb1.AppendText("The Software will only open on valid login with Login ID and Password Created by Administrator." + vbCrLf)
+        rtb1.AppendText(vbCrLf)
+        rtb1.AppendText("After Loging Successfully you will be redirected to the main interface of the software." + vbCrLf)
     End Sub
-    Sub t10()
+    Sub T3T4TshTopic()
         rtb1.Clear()
-        rtb1.AppendText("The Software will only open on valid login with Login ID and Password Created by Administrator." + Chr(13) + Chr(10))
-        rtb1.AppendText(Chr(13) + Chr(10))
-        rtb1.AppendText("After Loging Successfully you will be redirected to the main interface of the software." + Chr(13) + Chr(10))
+        rtb1.AppendText("The Software will only open on valid login with Login ID and Password Created by Administrator." + vbCrLf)
+        rtb1.AppendText(vbCrLf)
+        rtb1.AppendText("After Loging Successfully you will be redirected to the main interface of the software." + vbCrLf)
     End Sub
-    Sub t11()
+    Sub TotalProteinCountTopic()
         rtb1.Clear()
-        rtb1.AppendText("The Software will only open on valid login with Login ID and Password Created by Administrator." + Chr(13) + Chr(10))
-        rtb1.AppendText(Chr(13) + Chr(10))
-        rtb1.AppendText("After Loging Successfully you will be redirected to the main interface of the software." + Chr(13) + Chr(10))
+        rtb1.AppendText("The Software will only open on valid login with Login ID and Password Created by Administrator." + vbCrLf)
+        rtb1.AppendText(vbCrLf)
+        rtb1.AppendText("After Loging Successfully you will be redirected to the main interface of the software." + vbCrLf)
     End Sub
-    Sub t12()
+    Sub WidalTopic()
         rtb1.Clear()
-        rtb1.AppendText("The Software will only open on valid login with Login ID and Password Created by Administrator." + Chr(13) + Chr(10))
-        rtb1.AppendText(Chr(13) + Chr(10))
-        rtb1.AppendText("After Loging Successfully you will be redirected to the main interface of the software." + Chr(13) + Chr(10))
+        rtb1.AppendText("The Software will only open on valid login with Login ID and Password Created by Administrator." + vbCrLf)
+        rtb1.AppendText(vbCrLf)
+        rtb1.AppendText("After Loging Successfully you will be redirected to the main interface of the software." + vbCrLf)
     End Sub
-    Sub t13()
+    Sub DifferentialCountTopic()
         rtb1.Clear()
-        rtb1.AppendText("The Software will only open on valid login with Login ID and Password Created by Administrator." + Chr(13) + Chr(10))
-        rtb1.AppendText(Chr(13) + Chr(10))
-        rtb1.AppendText("After Loging Successfully you will be redirected to the main interface of the software." + Chr(13) + Chr(10))
+        rtb1.AppendText("The Software will only open on valid login with Login ID and Password Created by Administrator." + vbCrLf)
+        rtb1.AppendText(vbCrLf)
+        rtb1.AppendText("After Loging Successfully you will be redirected to the main interface of the software." + vbCrLf)
     End Sub
-    Sub t14()
+    Sub ChoosingFieldsTopic()
         rtb1.Clear()
-        rtb1.AppendText("The Software will only open on valid login with Login ID and Password Created by Administrator." + Chr(13) + Chr(10))
-        rtb1.AppendText(Chr(13) + Chr(10))
-        rtb1.AppendText("After Loging Successfully you will be redirected to the main interface of the software." + Chr(13) + Chr(10))
+        rtb1.AppendText("The Software will only open on valid login with Login ID and Password Created by Administrator." + vbCrLf)
+        rtb1.AppendText(vbCrLf)
+        rtb1.AppendText("After Loging Successfully you will be redirected to the main interface of the software." + vbCrLf)
     End Sub
     ''' <summary>
     ''' Used only by the final Else branch. Its text is what any node without its own branch
     ''' displays.
     ''' </summary>
-    Sub t15()
+    Sub OtherTopic()
         rtb1.Clear()
-        rtb1.AppendText("The Software will only open on valid login with Login ID and Password Created by Administrator." + Chr(13) + Chr(10))
-        rtb1.AppendText(Chr(13) + Chr(10))
-        rtb1.AppendText("After Loging Successfully you will be redirected to the main interface of the software." + Chr(13) + Chr(10))
+        rtb1.AppendText("The Software will only open on valid login with Login ID and Password Created by Administrator." + vbCrLf)
+        rtb1.AppendText(vbCrLf)
+        rtb1.AppendText("After Loging Successfully you will be redirected to the main interface of the software." + vbCrLf)
     End Sub
 End Class
