@@ -106,7 +106,7 @@ Public Class ClassCommon
             strCharacter = Convert.ToChar(Convert.ToInt32(Math.Floor(26 * objRnd.NextDouble)) + 65)
             sbRandomString.Append(strCharacter)
         Next
-        Return (sbRandomString.ToString())
+        Return sbRandomString.ToString()
     End Function
     Public Shared Function MD5Encrypt(ByVal stra As String) As String
         Dim ss As String = ""
@@ -123,7 +123,6 @@ Public Class ClassCommon
         Return ss
     End Function
     Public Shared Function CalDate(ByVal dy As DateTime) As Integer
-        Dim y As Integer = 2012
         Dim l As Integer
         Dim Yr As Integer = dy.Date.Year
         Dim DA As Integer = dy.DayOfYear
@@ -133,9 +132,7 @@ Public Class ClassCommon
                 Dim x As Double = 0
                 x = (s / 4)
                 Dim y2 As Integer = 0
-                Dim c As Double = 0
                 y2 = Math.Floor(x)
-                c = y2
                 If y2 < x Then
                     l = l + 365
                 Else
@@ -150,9 +147,7 @@ Public Class ClassCommon
                 Dim x As Double = 0
                 x = (s / 4)
                 Dim y2 As Integer = 0
-                Dim cc As Double = 0
                 y2 = Math.Floor(x)
-                cc = y2
                 If y2 < x Then
                     c = c - 365
                 Else
@@ -231,8 +226,6 @@ Public Class ClassCommon
 
     End Function
     Public Shared Function fyear(ByVal dy As Date) As Integer
-        Dim f_year As Integer
-        f_year = dy.Year
-        Return f_year
+        Return dy.Year
     End Function
 End Class

@@ -18,9 +18,9 @@ Public Class FrmCultureChamical
                 DgvChem.Rows.Add()
                 ' Query column order differs from the grid, so item 2 (nsl) goes to the first
                 ' column.
-                DgvChem.Rows(i).Cells(0).Value = (dt.Rows(i).Item(2)) 's.no
-                DgvChem.Rows(i).Cells(1).Value = (dt.Rows(i).Item(0)) 'chemical
-                DgvChem.Rows(i).Cells(2).Value = (dt.Rows(i).Item(1)) 'normal
+                DgvChem.Rows(i).Cells(0).Value = dt.Rows(i).Item(2) 's.no
+                DgvChem.Rows(i).Cells(1).Value = dt.Rows(i).Item(0) 'chemical
+                DgvChem.Rows(i).Cells(2).Value = dt.Rows(i).Item(1) 'normal
             Next
         End If
     End Sub

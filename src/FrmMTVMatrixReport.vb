@@ -144,11 +144,9 @@ Public Class FrmMTVMatrixReport
     End Sub
     Sub paidreport()
         If DgvRefferalReport3.Rows.Count > 1 Then
-            Dim rdcttl As Integer = 0
             For s = 0 To DgvRefferalReport3.Rows.Count - 2
                 Dim pdttest As Integer = 0
                 Dim pdttot As Integer = 0
-                Dim pdtcnt As Integer = 0
                 Dim rdctest As Integer = 0
                 Dim rdctot As Integer = 0
                 ' Receipt state lives in nMot: 0 is unpaid and '1' feeds the SetZero column. This
@@ -182,7 +180,6 @@ Public Class FrmMTVMatrixReport
     Sub unpaidreport()
         If DgvRefferalReport3.Rows.Count > 1 Then
             Dim cintotal As Integer = 0
-            Dim cintest As Integer = 0
 
             For s = 0 To DgvRefferalReport3.Rows.Count - 2
                 ' Unpaid uses the same cut formula as Total Cut, but only over receipts with nmot
@@ -191,8 +188,6 @@ Public Class FrmMTVMatrixReport
                 Dim dt As DataTable = ClassCommon.return_dt(qry)
                 If dt.Rows.Count > 0 Then
                     Dim discttotal As Integer = 0
-                    Dim ditest As Integer = 0
-                    Dim ditot As Integer = 0
                     Dim cuttotal As Integer = 0
                     Dim cuttest As Integer
                     For i = 0 To dt.Rows.Count - 1

@@ -104,16 +104,10 @@ Public Class FrmMTVMotivatorPayment
             Motivationn = 0
             Discountt = 0
             amtt = 0
-            Dim amtp As Double = 0
-            Dim a As String = ""
             Dim Cut As Integer = 0
-            Dim TCut As Integer = 0
-            Dim DCtt As Integer = 0
-            Dim CutT As Integer = 0
             Dim stc As Integer = 0
             Dim TCt As Integer = 0
 
-            Dim Disc2 As Double = 0
             Dim Disc2t As Integer = 0
             Dim Str As String = ""
             Dim Red As Integer = 0
@@ -405,7 +399,6 @@ Public Class FrmMTVMotivatorPayment
             g.DrawString(InvTitle, InvTitleFont, TitleBrush, RightShift4, 47)
         End If
         If INVSUBTITLE4 <> "" Then
-            CurrentY = CurrentY
             g.DrawString(INVSUBTITLE4, hfnt, TitleBrush, RightShift5, CurrentY)
         End If
         If INVSUBTITLE5 <> "" Then
@@ -478,7 +471,6 @@ Public Class FrmMTVMotivatorPayment
         ' Narration longer than 65 characters is split into lines of 65.
         If st1.Length > 65 Then
             CurrentY = CurrentY + InvoiceFontHeight + 8
-            Dim Z As Integer = 0
             ' Each pass prints the next 65 characters, until none is left. A 150-character
             ' narration prints as lines of 65, 65 and 20.
             Do While st1.Length > 0
@@ -489,7 +481,6 @@ Public Class FrmMTVMotivatorPayment
                     Arr = st1.Length
                 End If
 
-                Z = Z + Arr
                 Dim M As String = st1.Remove(Arr, st1.Length - Arr)
                 g.DrawString(M, InvoiceFont, BlackBrush, CurrentX, CurrentY)
 
@@ -585,12 +576,12 @@ Public Class FrmMTVMotivatorPayment
     Private Sub prnDocument_PrintPage_1(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles prnDocument.PrintPage
         ' Margins are taken from the page being printed, so SetOrderData must run after these are
         ' set.
-        leftMargin = Convert.ToInt32(e.MarginBounds.Left)
-        rightMargin = Convert.ToInt32(e.MarginBounds.Right)
-        topMargin = Convert.ToInt32(e.MarginBounds.Top)
-        bottomMargin = Convert.ToInt32(e.MarginBounds.Bottom)
-        InvoiceWidth = Convert.ToInt32(e.MarginBounds.Width)
-        InvoiceHeight = Convert.ToInt32(e.MarginBounds.Height)
+        leftMargin = e.MarginBounds.Left
+        rightMargin = e.MarginBounds.Right
+        topMargin = e.MarginBounds.Top
+        bottomMargin = e.MarginBounds.Bottom
+        InvoiceWidth = e.MarginBounds.Width
+        InvoiceHeight = e.MarginBounds.Height
         SetInvoiceHead(e.Graphics)
         SetOrderData(e.Graphics)
 

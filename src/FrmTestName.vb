@@ -95,9 +95,6 @@ Public Class FrmTestName
                     updatedata()
                 End If
             Else
-                Dim norm, unit As String
-                norm = TxtNormal.Text
-                unit = CmbUnit.Text
                 ' New tests are always stored with nType 1.
                 sql1 = "insert into TblTestMaster(cTest,cRange,nRate,cUnit,nType,nCut,nReport,cSpecimen) values ('" & SqlText(CmbTestName.Text) & "','" & SqlText(TxtNormal.Text) & "','" & SqlText(TxtCost.Text) & "','" & SqlText(CmbUnit.Text) & "','1','" & SqlText(TxtCut.Text) & "','" & rtyp & "','" & SqlText(CmbSpecimen.Text) & "')"
                 ClassCommon.execute_query(sql1)
@@ -145,9 +142,7 @@ Public Class FrmTestName
             CmbTestName.Focus()
             Exit Sub
         End If
-        Dim sql1, norm, unit As String
-        norm = TxtNormal.Text
-        unit = CmbUnit.Text
+        Dim sql1 As String
         ' Rows with nType 1 get every field, including range and unit.
         sql1 = "update TblTestMaster set nReport='" & rtyp & "', cRange='" & SqlText(TxtNormal.Text) & "',nRate='" & SqlText(TxtCost.Text) & "',cUnit='" & SqlText(CmbUnit.Text) & "',nCut='" & SqlText(TxtCut.Text) & "',cSpecimen='" & SqlText(CmbSpecimen.Text) & "' where cTest='" & SqlText(CmbTestName.Text) & "' and nType='1'"
         ClassCommon.execute_query(sql1)

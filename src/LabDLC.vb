@@ -1,4 +1,3 @@
-Imports System.Data.OleDb
 Public Class LabDLC
 
     Private Sub TextBox1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox1.TextChanged

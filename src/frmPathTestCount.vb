@@ -37,7 +37,6 @@ Public Class FrmPathTestCount
         Dim sql1 As String
         Dim dt1 As DataTable
         Dim cost As Integer
-        Dim totalpat As Integer
         Dim totalcost As Integer
 
         dtFrom = DtpDateFrom.Value.Date
@@ -61,16 +60,14 @@ Public Class FrmPathTestCount
                 dt1 = ClassCommon.return_dt(sql1)
                 ' Each matching entry adds one to the count and its cost to the amount, e.g. costs
                 ' 200 and 150 give 2 and 350.
-                Dim InPat, cPat, nCost, totalCost1 As Integer
-                InPat = 0
+                Dim cPat, nCost, totalCost1 As Integer
                 cPat = 0
                 nCost = 0
                 totalCost1 = 0
                 If dt1.Rows.Count > 0 Then
                     For j As Integer = 0 To dt1.Rows.Count - 1
-                        InPat = 1
                         nCost = dt1.Rows(j).Item(0)
-                        cPat = cPat + InPat
+                        cPat = cPat + 1
                         totalCost1 = totalCost1 + nCost
                     Next
                 End If
@@ -83,14 +80,14 @@ Public Class FrmPathTestCount
             Next
         End If
         cost = 0
-        totalpat = 0
+        totalcost = 0
         ' Count - 2 skips the trailing blank new row. The sum holds the total amount across all
         ' tests.
         For i As Integer = 0 To DgvDateWise.Rows.Count - 2
             cost = DgvDateWise.Rows(i).Cells(3).Value
-            totalpat = cost + totalpat
+            totalcost = cost + totalcost
         Next
-        TextBox1.Text = totalpat
+        TextBox1.Text = totalcost
         ' No single count is meaningful across different tests, so the count box shows "N/A".
         TextBox2.Text = "N/A"
     End Sub

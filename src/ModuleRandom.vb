@@ -1,6 +1,6 @@
 Imports System.Text
 
-Module Module2
+Module ModuleRandom
     Sub Main()
         'Explained in my example 1
         Dim newInt As Integer = GenerateRandomInteger(1000, 9999)
