@@ -1,6 +1,6 @@
 Public Class FrmMTVCreateRefferalDoc
     Dim rid As Integer = 0
-    Private Sub FrmCreateRefferalDoc_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub FrmMTVCreateRefferalDoc_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Only ADM = 1 may use this form; anyone else sees it close during load.
         If ADM = 1 Then
             Call Loadgridview()
@@ -14,7 +14,6 @@ Public Class FrmMTVCreateRefferalDoc
         Dim sql As String = ""
         Dim dt As DataTable
         Dim query As String
-        Dim s As String = ""
         ' Names must match exactly to count as duplicates; doubled quotes keep the name inside the
         ' SQL literal.
         query = "select cDocName from TblDoc where cDocName='" & Replace(CmbName.Text, "'", "''") & "' "
@@ -38,7 +37,7 @@ Public Class FrmMTVCreateRefferalDoc
         End If
     End Sub
 
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnAdUpdt.Click
+    Private Sub BtnAdUpdt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnAdUpdt.Click
         Call AddUpdate()
     End Sub
 
@@ -107,7 +106,7 @@ Public Class FrmMTVCreateRefferalDoc
 
         ' An empty result leaves the grid showing whatever it was bound to before.
         If dt.Rows.Count > 0 Then
-            DgvDoc.DataSource = (dt)
+            DgvDoc.DataSource = dt
 
         End If
     End Sub
