@@ -573,7 +573,7 @@ Public Class FrmMTVMotivatorPayment
 
     End Sub
 
-    Private Sub prnDocument_PrintPage_1(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles prnDocument.PrintPage
+    Private Sub prnDocument_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles prnDocument.PrintPage
         ' Margins are taken from the page being printed, so SetOrderData must run after these are
         ' set.
         leftMargin = e.MarginBounds.Left

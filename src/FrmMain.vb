@@ -195,7 +195,7 @@ Public Class FrmMain
     ''' Label4, Label5 and Button1 make up the Create Culture tile and open the same form as the New
     ''' Culture menu item.
     ''' </summary>
-    Private Sub Label5_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label5.Click, Label4.Click, Button1.Click
+    Private Sub Label5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label5.Click, Label4.Click, Button1.Click
         FrmCreateCulture.ShowDialog()
     End Sub
 
